@@ -1,0 +1,31 @@
+Public Class batch_Item
+    Public seeds() As Int32
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim F As New OpenFileDialog
+        F.InitialDirectory = Application.StartupPath
+        F.Title = "Select Master File"
+        F.Multiselect = True
+        F.Filter = "Integrate Project Files (*.iproj)|*.iproj"
+        ' Cleared before the picker opens, so cancelling it leaves the project field empty.
+        proj_name_txt.Text = ""
+
+        If F.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            For Each fil As String In F.FileNames
+                ' Selected paths are joined with ";" into one string, e.g. "a.iproj;b.iproj".
+                If proj_name_txt.Text = "" Then
+                    proj_name_txt.Text = fil
+                Else
+                    proj_name_txt.Text = proj_name_txt.Text & ";" & fil
+                End If
+            Next
+
+
+        End If
+    End Sub
+
+
+    Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
+
+    End Sub
+End Class
