@@ -102,9 +102,9 @@ Public Class F1
         dialog.Filter = "Text Files (*.txt)|*.txt"
         If (dialog.ShowDialog(Me) = DialogResult.OK) Then
             Dim chosen_f_path As String
-            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOf("\"))
+            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
             Dim file_name As String
-            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOf("\") + 1, dialog.FileName.Length - dialog.FileName.LastIndexOf("\") - 1)
+            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOfAny({"\"c, "/"c}) + 1, dialog.FileName.Length - dialog.FileName.LastIndexOfAny({"\"c, "/"c}) - 1)
             If chosen_f_path = Proj_path Then
                 file1_txt.Text = file_name
                 file1 = file1_txt.Text
@@ -126,9 +126,9 @@ Public Class F1
         dialog.Filter = "Text Files (*.txt)|*.txt"
         If (dialog.ShowDialog(Me) = DialogResult.OK) Then
             Dim chosen_f_path As String
-            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOf("\"))
+            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
             Dim file_name As String
-            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOf("\") + 1, dialog.FileName.Length - dialog.FileName.LastIndexOf("\") - 1)
+            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOfAny({"\"c, "/"c}) + 1, dialog.FileName.Length - dialog.FileName.LastIndexOfAny({"\"c, "/"c}) - 1)
             If chosen_f_path = Proj_path Then
                 file2_txt.Text = file_name
                 file2 = file2_txt.Text
@@ -145,9 +145,9 @@ Public Class F1
         dialog.Filter = "Text Files (*.txt)|*.txt"
         If (dialog.ShowDialog(Me) = DialogResult.OK) Then
             Dim chosen_f_path As String
-            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOf("\"))
+            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
             Dim file_name As String
-            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOf("\") + 1, dialog.FileName.Length - dialog.FileName.LastIndexOf("\") - 1)
+            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOfAny({"\"c, "/"c}) + 1, dialog.FileName.Length - dialog.FileName.LastIndexOfAny({"\"c, "/"c}) - 1)
             If chosen_f_path = Proj_path Then
                 file3_txt.Text = file_name
                 file3 = file3_txt.Text
@@ -164,10 +164,10 @@ Public Class F1
         dialog.Filter = "Text Files (*.txt)|*.txt"
         If (dialog.ShowDialog(Me) = DialogResult.OK) Then
             Dim chosen_f_path As String
-            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOf("\"))
+            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
 
             Dim file_name As String
-            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOf("\") + 1, dialog.FileName.Length - dialog.FileName.LastIndexOf("\") - 1)
+            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOfAny({"\"c, "/"c}) + 1, dialog.FileName.Length - dialog.FileName.LastIndexOfAny({"\"c, "/"c}) - 1)
             If chosen_f_path = Proj_path Then
                 file4_txt.Text = file_name
                 file4 = file4_txt.Text
@@ -184,9 +184,9 @@ Public Class F1
         dialog.Filter = "Text Files (*.txt)|*.txt"
         If (dialog.ShowDialog(Me) = DialogResult.OK) Then
             Dim chosen_f_path As String
-            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOf("\"))
+            chosen_f_path = dialog.FileName.Substring(0, dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
             Dim file_name As String
-            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOf("\") + 1, dialog.FileName.Length - dialog.FileName.LastIndexOf("\") - 1)
+            file_name = dialog.FileName.Substring(dialog.FileName.LastIndexOfAny({"\"c, "/"c}) + 1, dialog.FileName.Length - dialog.FileName.LastIndexOfAny({"\"c, "/"c}) - 1)
             If chosen_f_path = Proj_path Then
                 file5_txt.Text = file_name
                 file5 = file5_txt.Text
@@ -366,8 +366,8 @@ Public Class F1
             Dim FileName As String
             FileName = fdialog.FileName
             Dim Path As String
-            Path = FileName.LastIndexOf("\")
-            Path = FileName.Substring(0, FileName.LastIndexOf("\"))
+            Path = FileName.LastIndexOfAny({"\"c, "/"c})
+            Path = FileName.Substring(0, FileName.LastIndexOfAny({"\"c, "/"c}))
 
             Dim reader As StreamReader
             reader = My.Computer.FileSystem.OpenTextFileReader(FileName)

@@ -8,7 +8,7 @@ Partial Class F2
             file_dialog.Title = "Select File_5"
             file_dialog.Filter = file_patern
             If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOf("\") - 1)
+                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
                 Call Load_File5(file_dialog.FileName)
             End If
         Catch err As Exception
@@ -359,7 +359,7 @@ Partial Class F2
             save_dialog.InitialDirectory = Main.dial_init_path
             save_dialog.Filter = file_patern
             If save_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                Main.dial_init_path = save_dialog.FileName.Substring(0, save_dialog.FileName.LastIndexOf("\") - 1)
+                Main.dial_init_path = save_dialog.FileName.Substring(0, save_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
                 ' Opened in append mode without a delete, so an existing file gets the list added
                 ' at its end.
                 file_stream = My.Computer.FileSystem.OpenTextFileWriter(save_dialog.FileName, True)

@@ -35,7 +35,7 @@ Partial Public Class F2
 
 
                 ' The folder of the chosen file becomes the start folder for the next dialog.
-                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOf("\"))
+                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
 
                 Dim fn As String = file_dialog.FileName
 
@@ -113,7 +113,7 @@ Partial Public Class F2
 
             If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOf("\"))
+                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
                 Dim maxphase() As Short = get_max_phase(file_dialog.FileName)
                 Load_File3(file_dialog.FileName)
 
@@ -307,11 +307,11 @@ Partial Public Class F2
             file_dialog.Filter = file_patern
 
             If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOf("\"))
+                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
 
                 Dim fn As String = file_dialog.FileName
 
-                Dim fpath As String = fn.Substring(0, fn.LastIndexOf("\"))
+                Dim fpath As String = fn.Substring(0, fn.LastIndexOfAny({"\"c, "/"c}))
 
                 Dim File0_port As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(file_dialog.FileName)
 

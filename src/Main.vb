@@ -41,7 +41,7 @@ Public Class Main
         t1 = sr.ReadLine
         proj_name = sr.ReadLine
         proj_path = sr.ReadLine
-        proj_path = filename.Substring(0, filename.LastIndexOf("\"))
+        proj_path = filename.Substring(0, filename.LastIndexOfAny({"\"c, "/"c}))
         file_name = sr.ReadLine
         proj_des = sr.ReadLine
         tll = sr.ReadLine()
@@ -519,7 +519,7 @@ Public Class Main
             Dim cf As F1
             Dim sraux As StreamReader
             str = openfiledialog.FileName
-            dial_init_path = str.Substring(0, str.LastIndexOf("\"))
+            dial_init_path = str.Substring(0, str.LastIndexOfAny({"\"c, "/"c}))
             Dim sr As StreamReader
             sr = My.Computer.FileSystem.OpenTextFileReader(str)
             Dim t1 As String
@@ -651,7 +651,7 @@ Public Class Main
                 If (File.Exists(str1)) Then
                     load_proj(str1)
                     update_menus()
-                    dial_init_path = str1.Substring(0, str1.LastIndexOf("\"))
+                    dial_init_path = str1.Substring(0, str1.LastIndexOfAny({"\"c, "/"c}))
                 End If
 
 
@@ -690,7 +690,7 @@ Public Class Main
         OpenFileDialog.Title = "Select Batch File"
         OpenFileDialog.Filter = "Integrate Batch Files (*.ilst)|*.ilst|All Files (*.*)|*.*"
         If OpenFileDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-            bf1 = OpenFileDialog.FileName.Substring(OpenFileDialog.FileName.LastIndexOf("\") + 1)
+            bf1 = OpenFileDialog.FileName.Substring(OpenFileDialog.FileName.LastIndexOfAny({"\"c, "/"c}) + 1)
 
         End If
     End Sub
