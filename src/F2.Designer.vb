@@ -244,6 +244,11 @@ Partial Class F2
         Me.Label24 = New System.Windows.Forms.Label()
         Me.File3_Des_txt = New System.Windows.Forms.TextBox()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
+        Me.ListBox1.Items.AddRange(New Object() {"Sample Input File", "3600.001 900  900   1   0", "", _
+            "none", "none", "none", "none", "none", "none", "none", "none", "none", "none", _
+            "none", "none", "none", "none", "none", "none", "none", "none", "none", "none", _
+            "none", "none", "none", "none", "none", "none", "none", "none", "none", "none", _
+            "none", "none"})
         Me.Common_menu.SuspendLayout()
         Me.File1_menu.SuspendLayout()
         Me.File2_menu.SuspendLayout()
@@ -1318,6 +1323,7 @@ Partial Class F2
         Me.File5_Grid.ColumnHeadersHeight = 40
         Me.File5_Grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Incident_num, Me.link_num, Me.nu_incidents, Me.Start_time, Me.File5_end_time})
         Me.File5_Grid.Location = New System.Drawing.Point(6, 116)
+        Me.File5_Grid.ContextMenuStrip = Me.Grid_mnu
         Me.File5_Grid.Name = "File5_Grid"
         Me.File5_Grid.Size = New System.Drawing.Size(474, 309)
         Me.File5_Grid.TabIndex = 22
@@ -1449,6 +1455,7 @@ Partial Class F2
         Me.File4_Grid.ColumnHeadersHeight = 40
         Me.File4_Grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OD_num, Me.Origin_Zone, Me.Dest_Zone, Me.Deprt_Rate, Me.RHVF, Me.Begin_Time, Me.End_Time, Me.Class1_F, Me.Class2_Ratio, Me.Class3_Ratio, Me.Class4_Ratio, Me.Class5_Ratio, Me.VP_Ratio, Me.Car_Len_Eq})
         Me.File4_Grid.Location = New System.Drawing.Point(9, 143)
+        Me.File4_Grid.ContextMenuStrip = Me.Grid_mnu
         Me.File4_Grid.Name = "File4_Grid"
         Me.File4_Grid.Size = New System.Drawing.Size(474, 239)
         Me.File4_Grid.TabIndex = 22

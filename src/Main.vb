@@ -283,6 +283,7 @@ Public Class Main
             cf.proj_name = Dialog1.TextBox1.Text
             cf.Proj_path = Dialog1.proj_folder & "\" & cf.proj_name
             cf.proj_file = Dialog1.proj_file
+            cf.Proj_file_path = Dialog1.proj_folder
             cf.route_opt.Text = CStr(cf.master_format)
             cf.des_txt.Text = Dialog1.TextBox3.Text
             cf.ListBox1.Items(0) = Dialog1.TextBox1.Text & ": " & Dialog1.TextBox3.Text
