@@ -78,7 +78,7 @@ Partial Class F2
         update_list_file(6, File3_name_txt.Text)
     End Sub
 
-    Private Sub File1_Save_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File1_Save_menu.Click
+    Private Sub File1_Save_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File1_Save_menu.Click, File1_save_Button.Click
         Dim i, j As Integer
         Dim file_stream As IO.StreamWriter
         Dim Node_stream As String
