@@ -25,7 +25,14 @@ Public Class batch_Item
     End Sub
 
 
+    ''' <summary>
+    ''' Draws as many seeds as 'Number of runs/seeds' says, each within the seed range.
+    ''' </summary>
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-
+        Dim r As New Random
+        ReDim seeds(num_seeds.Value - 1)
+        For i As Integer = 0 To seeds.Length - 1
+            seeds(i) = r.Next(CInt(min_seed_txt.Text), CInt(max_seed_txt.Text) + 1)
+        Next
     End Sub
 End Class
