@@ -115,12 +115,6 @@ Partial Public Class F2
     ''' These strings also start as Nothing until assigned.
     ''' </summary>
     Private txt As String, file1 As String, file2 As String, file3 As String, file4 As String, file5 As String, file10 As String
-    ''' <summary>
-    ''' Like all Integer fields, these start at 0 until assigned.
-    ''' </summary>
-    Private file2_gird_temp_idx As Integer
-    Private file3_gird_temp_idx As Integer
-    Private file5_gird_temp_idx As Integer
 
     ''' <summary>
     ''' Starts False until set.
