@@ -106,7 +106,7 @@ Public Class Main
         If cf.in_fldr.EndsWith("\") = False Then
             cf.in_fldr = cf.in_fldr & "\"
         End If
-        cf.Proj_path = cf.in_fldr
+        cf.Proj_path = IO.Path.Combine(Application.StartupPath, cf.in_fldr)
         cf.ListBox1.Items(2 + cf.routing_lines) = cf.in_fldr
 
         t2 = sr2.ReadLine()
@@ -118,7 +118,6 @@ Public Class Main
         Loop
         t2 = t2 & "\"
         cf.out_fldr_txt.Text = t2
-        cf.out_fldr_txt.Text = cf.out_fldr
         cf.file1_name_txt.Text = sr2.ReadLine()
         cf.File2_name_txt.Text = sr2.ReadLine()
         cf.File3_name_txt.Text = sr2.ReadLine()
