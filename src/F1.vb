@@ -415,7 +415,7 @@ Public Class F1
     ''' Opens the master file with whatever program Windows associates with its extension.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        System.Diagnostics.Process.Start(master_filename)
+        F2.edit_file(master_filename)
     End Sub
 
     Private Sub Cancel_Click(sender As Object, e As EventArgs)

@@ -15,7 +15,7 @@ Partial Public Class F2
 
     Private Sub open_out_file_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles open_out_file.Click
         Try
-            System.Diagnostics.Process.Start(open_out_file.Tag)
+            edit_file(open_out_file.Tag)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -31,7 +31,7 @@ Partial Public Class F2
     ''' </summary>
     Private Sub open_file10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles open_file10.Click
         Try
-            System.Diagnostics.Process.Start(out_fldr & ListBox1.Items(13 + routing_lines))
+            edit_file(out_fldr & ListBox1.Items(13 + routing_lines))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -65,7 +65,7 @@ Partial Public Class F2
     ''' </summary>
     Private Sub open_file28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles open_file28.Click
         Try
-            System.Diagnostics.Process.Start(out_fldr & ListBox1.Items(31 + routing_lines))
+            edit_file(out_fldr & ListBox1.Items(31 + routing_lines))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -104,11 +104,16 @@ Partial Public Class F2
     End Sub
 
     ''' <summary>
-    ''' Opens the file with the program the desktop gives for it.
+    ''' Opens the file with the program the desktop gives for it. Mono does not hand a document
+    ''' to the desktop's opener, so there xdg-open is called with the path itself.
     ''' </summary>
-    Private Sub edit_file(ByVal path As String)
+    Friend Shared Sub edit_file(ByVal path As String)
         Try
-            System.Diagnostics.Process.Start(path)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                System.Diagnostics.Process.Start("xdg-open", """" & path.Replace("\", "/") & """")
+            Else
+                System.Diagnostics.Process.Start(path)
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -665,12 +665,12 @@ Public Class Main
 
     Private Sub IndexToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles IndexToolStripMenuItem.Click
 
-        Process.Start("Integration Manual 1.pdf", ProcessWindowStyle.Maximized)
+        F2.edit_file("Integration Manual 1.pdf")
 
     End Sub
 
     Private Sub SearchToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SearchToolStripMenuItem.Click
-        Process.Start("Integration Manual 2.pdf", ProcessWindowStyle.Maximized)
+        F2.edit_file("Integration Manual 2.pdf")
     End Sub
 
     Private Sub NewToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles NewToolStripMenuItem1.Click
