@@ -143,9 +143,9 @@ Partial Public Class F2
     Private Sub ResetRowTemplateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetRowTemplateToolStripMenuItem.Click
         Select Case wf
             Case 1
-                file1_temp = file1_default_temp
+                file1_temp = file1_default_temp.Clone()
             Case 2
-                file2_temp = file2_default_temp
+                file2_temp = file2_default_temp.Clone()
             Case 3
                 ' -1 marks that no template row is held.
                 file3_gird_temp_idx = -1

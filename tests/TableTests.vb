@@ -74,6 +74,10 @@ Public Class TableTests
         cf.ResetRowTemplateToolStripMenuItem.PerformClick()
         cf.File2_num_links.Value = 4
         Assert.Equal("100", cf.File2_Grid(5, 3).Value)
+        cf.SAT.PerformClick()
+        cf.ResetRowTemplateToolStripMenuItem.PerformClick()
+        cf.File2_num_links.Value = 5
+        Assert.Equal("100", cf.File2_Grid(5, 4).Value)
         SelectNode(cf, "File5")
         cf.File5_num_incident.Value = 1
         cf.File5_Grid(3, 0).Value = "77"
