@@ -195,7 +195,7 @@ Partial Public Class F2
 
     Private Sub File4_num_OD_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File4_num_OD.ValueChanged
         set_rows(File4_Grid, File4_num_OD.Value, Val(File4_Ist_OD_txt.Text), file4_default_temp, file4_gird_temp_idx)
-        File4_Last_OD_txt.Text = (Val(File4_Ist_OD_txt.Text) + File4_num_OD.Value - 1).ToString
+        File4_Ist_OD_txt_TextChanged(Nothing, Nothing)
     End Sub
 
     ''' <summary>
