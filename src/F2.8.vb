@@ -97,7 +97,13 @@ Partial Public Class F2
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Fits the frames to the panel once the window is made. While InitializeComponent lays it
+    ''' out, or while Mono shrinks an MDI child to its title bar, the panel has no room, and a
+    ''' plan grid sized to nothing can't be scaled back.
+    ''' </summary>
     Private Sub F2_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        If Not IsHandleCreated OrElse SplitContainer1.Panel2.Height <= 10 Then Exit Sub
         For Each frame As Control In SplitContainer1.Panel2.Controls
             frame.Size = New Size(SplitContainer1.Panel2.Width - 10, SplitContainer1.Panel2.Height - 10)
         Next
