@@ -590,7 +590,7 @@ Partial Public Class F2
             .Top = open_out_file.Top
             .Height = open_out_file.Height
 
-            .Tag = out_fldr + ListBox1.Items(item_i + routing_lines)
+            .Tag = out_fldr + ListBox1.Items(item_i)
 
             If ListBox1.Items(item_i) <> "none" Then
                 If IO.File.Exists(out_fldr + ListBox1.Items(item_i)) Then

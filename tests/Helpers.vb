@@ -50,4 +50,12 @@ Module Helpers
     Sub SelectNode(ByVal cf As BelraTro.F2, ByVal name As String)
         cf.TV.SelectedNode = cf.TV.Nodes.Find(name, True)(0)
     End Sub
+
+    ''' <summary>Clicks the file name of an Output Files row, which places its Open and Delete buttons.</summary>
+    Sub ClickOutputRow(ByVal cf As BelraTro.F2, ByVal row As Integer)
+        SelectNode(cf, "Output_Files")
+        Dim at As Rectangle = cf.ListView2.Items(row).SubItems(2).Bounds
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, at.X + 2, at.Y + 2, 0)
+        GetType(BelraTro.F2).GetMethod("ListView2_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cf, {cf.ListView2, click})
+    End Sub
 End Module

@@ -24,10 +24,7 @@ Public Class PathTests
         Dim out_file As String = Application.StartupPath & "/IProjects/Out/Output/Out_11.out"
         IO.Directory.CreateDirectory(Application.StartupPath & "/IProjects/Out/Output")
         IO.File.WriteAllText(out_file, "output")
-        SelectNode(cf, "Output_Files")
-        Dim at As Rectangle = cf.ListView2.Items(1).SubItems(2).Bounds
-        Dim click As New MouseEventArgs(MouseButtons.Left, 1, at.X + 2, at.Y + 2, 0)
-        GetType(BelraTro.F2).GetMethod("ListView2_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cf, {cf.ListView2, click})
+        ClickOutputRow(cf, 1)
         Assert.True(cf.open_out_file.Enabled)
         cf.open_out_file.PerformClick()
         Assert.True(cf.delete_out_file.Enabled)
