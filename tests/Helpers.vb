@@ -10,10 +10,15 @@ Module Helpers
         Return d
     End Function
 
-    ''' <summary>The main window, created and shown as the program does it.</summary>
+    ''' <summary>
+    ''' The main window, created and shown as the program does it. Pending window messages are
+    ''' handled first, as the program's message loop would, so that what another test's windows
+    ''' left behind does not disturb the next dialog or focus change.
+    ''' </summary>
     Function MainWindow() As BelraTro.Main
         Dim m As BelraTro.Main = BelraTro.My.MyProject.Forms.Main
         If Not m.Visible Then m.Show()
+        Application.DoEvents()
         Return m
     End Function
 
