@@ -18,11 +18,10 @@ Public Class PathTests
         IO.Directory.Delete(Application.StartupPath & "/IProjects", True)
     End Sub
 
-    <Fact>
-    Sub An_output_file_of_a_relative_project_can_be_opened_and_deleted()
-        Dim cf As BelraTro.F2 = OpenRelative("Out")
-        Dim out_file As String = Application.StartupPath & "/IProjects/Out/Output/Out_11.out"
-        IO.Directory.CreateDirectory(Application.StartupPath & "/IProjects/Out/Output")
+    ''' <summary>Writes the File 11 output of the relative project name, then opens and deletes it from its row.</summary>
+    Private Sub OpenAndDeleteOutput(ByVal cf As BelraTro.F2, ByVal name As String)
+        Dim out_file As String = Application.StartupPath & "/IProjects/" & name & "/Output/" & name & "_11.out"
+        IO.Directory.CreateDirectory(Application.StartupPath & "/IProjects/" & name & "/Output")
         IO.File.WriteAllText(out_file, "output")
         ClickOutputRow(cf, 1)
         Assert.True(cf.open_out_file.Enabled)
@@ -32,5 +31,25 @@ Public Class PathTests
         Assert.False(IO.File.Exists(out_file))
         cf.Close()
         IO.Directory.Delete(Application.StartupPath & "/IProjects", True)
+    End Sub
+
+    <Fact>
+    Sub An_output_file_of_a_reopened_relative_project_can_be_opened_and_deleted()
+        OpenAndDeleteOutput(OpenRelative("Out"), "Out")
+    End Sub
+
+    <Fact>
+    Sub An_output_file_of_a_new_project_can_be_opened_and_deleted()
+        If IO.Directory.Exists(Application.StartupPath & "/IProjects") Then IO.Directory.Delete(Application.StartupPath & "/IProjects", True)
+        Dim m As BelraTro.Main = MainWindow()
+        Dim dial As BelraTro.Dialog1 = BelraTro.My.MyProject.Forms.Dialog1
+        Dim press_ok As New Timer With {.Interval = 100}
+        AddHandler press_ok.Tick, Sub()
+                                      If dial.Visible Then press_ok.Stop() : dial.OK_Button.PerformClick()
+                                  End Sub
+        press_ok.Start()
+        m.NewToolStripMenuItem.PerformClick()
+        Dim cf As BelraTro.F2 = m.ActiveMdiChild
+        OpenAndDeleteOutput(cf, cf.proj_name)
     End Sub
 End Class
