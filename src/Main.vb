@@ -295,7 +295,6 @@ Public Class Main
                 cf.ListBox1.Items((2 + cf.routing_lines)) = lp & "\"
                 cf.in_fldr = lp
                 cf.out_fldr_txt.Text = lp & "\Output\"
-                cf.out_fldr = IO.Path.Combine(Application.StartupPath, lp & "\Output\")
             Else
                 cf.ListBox1.Items((2 + cf.routing_lines)) = cf.Proj_path & "\"
                 cf.in_fldr = cf.Proj_path
