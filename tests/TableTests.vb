@@ -94,8 +94,7 @@ Public Class TableTests
         Dim iproj As String = MakeProject(dir, "G")
         Dim rest As String = vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "2" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0"
         IO.File.WriteAllLines(dir & "/G/G_03.txt", {"plans of G", "2" & vbTab & "1" & vbTab & "1.0", "1", "1" & vbTab & "60" & rest, "2" & vbTab & "90" & rest})
-        Dim first As BelraTro.F2 = Open(iproj)
-        For Each cf As BelraTro.F2 In {first, Open(iproj)}
+        For Each cf As BelraTro.F2 In {Open(iproj), Open(iproj)}
             Dim plan As DataGridView = cf.File3_tab.TabPages(0).Controls("File3_Grid_0")
             Assert.Equal(2, plan.RowCount)
             Assert.Equal("90", plan(1, 1).Value)
