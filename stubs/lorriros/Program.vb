@@ -22,7 +22,7 @@ Module Program
         Dim routing_lines As Integer = {0, 2, 8}(CInt(line1(3)) - 1)
         ' The older editor's copy holds 33 lines and no routing lines.
         If msf.Length < 35 + routing_lines Then routing_lines = 0
-        Dim item As Func(Of Integer, String) = Function(i) msf(i + routing_lines)
+        Dim item As Func(Of Integer, String) = Function(i) If(i + routing_lines < msf.Length, msf(i + routing_lines), "none")
         Dim in_fldr As String = Local(item(2))
         Dim out_fldr As String = Local(item(3))
         Dim sim_time As String = If(args.Length > 2, args(2), line1(0))
