@@ -48,6 +48,7 @@ Partial Class F2
             Next
             file_stream.Close()
         Catch err As Exception
+            If Not file_stream Is Nothing Then file_stream.Close()
             MsgBox(err.Message)
         End Try
     End Sub
@@ -88,13 +89,14 @@ Partial Class F2
             For i = 0 To File1_Grid.Rows.Count - 1
                 ' The last column is not checked.
                 For j = 0 To File1_Grid.ColumnCount - 2
-                    If File1_Grid.Item(j, i).Value Is Nothing Then MsgBox("Empty Cell at " & i.ToString & "," & j.ToString & "." & vbLf & vbLf & "Data will not be saved", MsgBoxStyle.OkOnly, "Error:")
+                    If File1_Grid.Item(j, i).Value Is Nothing Then MsgBox("Empty Cell at " & i.ToString & "," & j.ToString & "." & vbLf & vbLf & "Data will not be saved", MsgBoxStyle.OkOnly, "Error:") : Exit Sub
 
                 Next
             Next
 
         Catch err As Exception
             MsgBox(err.Message & vbLf & vbLf & "Data will not be saved", MsgBoxStyle.OkOnly, "Error:")
+            Exit Sub
         End Try
         Try
             Dim path As String
@@ -121,7 +123,7 @@ Partial Class F2
         Catch err As Exception
             MsgBox(err.Message)
         End Try
-        file_stream.Close()
+        If Not file_stream Is Nothing Then file_stream.Close()
 
     End Sub
 
@@ -134,14 +136,16 @@ Partial Class F2
         plan = Convert.ToInt32(File3_num_plans.Value)
 
         Try
-            ' The designer's first tab page already exists, so plan 1 only needs its grid built.
-            If plan = 1 And current = 1 Then
+            ' The designer's first tab page already exists, so the first plan only needs its grid
+            ' built there.
+            If plan > 0 And file3_num_grids = 0 And current = 1 Then
                 Call new_File3_grid(0)
                 File3_tab.TabPages.Item(0).Controls.Add(file3_grids(0))
                 file3_num_grids = 1
                 file3_grids(0).Tag = 2
                 AddHandler file3_grids(0).CellValueChanged, AddressOf edit_file3_grids
-            ElseIf current < plan Then
+            End If
+            If current < plan Then
                 For k = current To plan - 1
                     Call new_File3_grid(k)
                     mypage = New TabPage
@@ -323,11 +327,12 @@ Partial Class F2
                 End If
             Next
         Catch err As Exception
-            ' Recovery depends on the exact message text. Any other exception here is dropped
-            ' without a message.
+            ' Recovery depends on the exact message text. Any other exception here is shown.
             If err.Message.StartsWith("Operation is not valid because it results in a reentrant call to the SetCurrentCellAddressCore function") Then
                 file3_grids(File3_tab.SelectedIndex).ClearSelection()
                 file3_grids(File3_tab.SelectedIndex).CurrentCell = file3_grids(File3_tab.SelectedIndex)(e_cell.ColumnIndex, e_cell.RowIndex)
+            Else
+                MsgBox(err.Message)
             End If
         End Try
     End Sub
@@ -360,9 +365,8 @@ Partial Class F2
             save_dialog.Filter = file_patern
             If save_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 Main.dial_init_path = save_dialog.FileName.Substring(0, save_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
-                ' Opened in append mode without a delete, so an existing file gets the list added
-                ' at its end.
-                file_stream = My.Computer.FileSystem.OpenTextFileWriter(save_dialog.FileName, True)
+                ' Opened without append, so an existing file is replaced by the list.
+                file_stream = My.Computer.FileSystem.OpenTextFileWriter(save_dialog.FileName, False)
                 For i = 0 To ListBox1.Items.Count - 1
                     file_stream.WriteLine(ListBox1.Items(i))
                 Next
@@ -400,8 +404,9 @@ Partial Class F2
 
                 Next
             Next
-            ' Starts at 1, so a grid with no rows still keeps one signal pair.
-            max_sig = 1
+            ' Starts at 2, the fewest phases a row holds, so a grid with no rows still keeps the
+            ' two phase pairs that add_columns and edit_file3_grids expect.
+            max_sig = 2
 
             For l = 0 To file3_grids(File3_tab.SelectedIndex).Rows.Count - 1
                 If file3_grids(File3_tab.SelectedIndex).Rows(l).Cells(5).Value > max_sig Then
@@ -469,6 +474,7 @@ Partial Class F2
                 ' Each plan block starts with its 1-based plan number.
                 file_stream.WriteLine((i + 1).ToString)
                 f_grid = file3_grids(i)
+                f_grid.EndEdit()
                 For Each line In f_grid.Rows
                     data = line.Cells(0).Value.ToString
                     For j = 1 To 5
@@ -489,6 +495,7 @@ Partial Class F2
 
             file_stream.Close()
         Catch err As Exception
+            If Not file_stream Is Nothing Then file_stream.Close()
             MsgBox(err.Message)
         End Try
     End Sub

@@ -7,14 +7,17 @@ Partial Public Class F2
 
             File3_Grid.EndEdit()
 
-            For Each row As DataGridViewRow In File2_Grid.Rows
-                For Each cl As DataGridViewCell In row.Cells
-                    ' A cell whose Value is Nothing throws here. That lands in the Catch, which
-                    ' aborts the save before any file is touched.
-                    Dim str As String = cl.Value.ToString
-                    If String.IsNullOrEmpty(str) Then
+            For file_i As Integer = 0 To file3_num_grids - 1
+                file3_grids(file_i).EndEdit()
+                For Each row As DataGridViewRow In file3_grids(file_i).Rows
+                    For Each cl As DataGridViewCell In row.Cells
+                        ' A cell whose Value is Nothing throws here. That lands in the Catch, which
+                        ' aborts the save before any file is touched.
+                        Dim str As String = cl.Value.ToString
+                        If String.IsNullOrEmpty(str) Then
 
-                    End If
+                        End If
+                    Next
                 Next
             Next
 
@@ -207,16 +210,17 @@ Partial Public Class F2
         tit_tmp = file3_port.ReadLine
 
         Dim srtarr() As String = tit_tmp.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
+        Dim num_sig As Integer = Int(srtarr(0))
 
         ' The For bound is evaluated once, so reassigning srtarr inside the loop does not change
-        ' the number of plans read.
+        ' the number of plans read; the signal count is kept in num_sig for the same reason.
         For i = 0 To Int(srtarr(1)) - 1
             tit_tmp = file3_port.ReadLine
 
             ' Each plan starts at 1 and keeps the largest phase count (column 5) over its signals.
             ' Signals with 2, 3 and 2 phases give 3.
             and_crit(i) = 1
-            For j = 0 To srtarr(0) - 1
+            For j = 0 To num_sig - 1
                 tit_tmp = file3_port.ReadLine
                 srtarr = tit_tmp.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
                 If and_crit(i) < Int(srtarr(5)) Then and_crit(i) = Int(srtarr(5))
@@ -388,6 +392,7 @@ Partial Public Class F2
                             ' Used only when the first input file is not beside the master file;
                             ' the paths are then taken under the project name.
                             fpath = fpath & tmp_proj_name
+                            If Not fpath.EndsWith("\") Then fpath = fpath & "\"
 
                             Load_File1(fpath & tmp_str)
                             Load_File2(fpath & File0_port.ReadLine)

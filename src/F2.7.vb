@@ -27,6 +27,7 @@ Partial Public Class F2
             Next
             file_stream.Close()
         Catch err As Exception
+            If Not file_stream Is Nothing Then file_stream.Close()
             MsgBox(err.Message)
         End Try
     End Sub
@@ -57,6 +58,7 @@ Partial Public Class F2
             Next
             file_stream.Close()
         Catch err As Exception
+            If Not file_stream Is Nothing Then file_stream.Close()
             MsgBox(err.Message)
         End Try
     End Sub

@@ -771,7 +771,7 @@ Partial Class F2
         Me.File2_Grid.Location = New System.Drawing.Point(9, 157)
         Me.File2_Grid.Name = "File2_Grid"
         Me.File2_Grid.RowHeadersWidth = 25
-        Me.File2_Grid.RowTemplate.ContextMenuStrip = Me.Common_menu
+        Me.File2_Grid.RowTemplate.ContextMenuStrip = Me.Grid_mnu
         Me.File2_Grid.Size = New System.Drawing.Size(709, 273)
         Me.File2_Grid.TabIndex = 22
         'LinkID

@@ -22,6 +22,24 @@ Module Helpers
         Return m
     End Function
 
+    ''' <summary>
+    ''' Runs act and closes each modal window it opens (message boxes, file and folder pickers) as
+    ''' a user closes it, and returns their captions in order.
+    ''' </summary>
+    Function CloseModals(ByVal act As Action) As List(Of String)
+        Dim closed As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal Then closed.Add(f.Text) : f.Close() : Exit For
+                               Next
+                           End Sub
+        t.Start()
+        act()
+        t.Stop()
+        Return closed
+    End Function
+
     ''' <summary>The master file's 35 lines (routing option 1) for project name in in_fldr.</summary>
     Function MasterLines(ByVal name As String, ByVal in_fldr As String, ByVal out_fldr As String) As List(Of String)
         Dim l As New List(Of String) From {name & ": test project", "  3600 900 900 1 0", in_fldr, out_fldr}
