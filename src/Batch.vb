@@ -88,6 +88,6 @@ Public Class Batch
         Dim msf() As String = IO.File.ReadAllLines(proj_file.Substring(0, proj_file.LastIndexOfAny({"\"c, "/"c})) & "\" & proj(1) & "\" & proj(3))
         Dim route_opt As Integer = Int(msf(1).Split(New String() {" ", vbTab}, StringSplitOptions.RemoveEmptyEntries)(3))
         Dim routing_lines() As Integer = {0, 2, 8}
-        Return exe_name & "   " & msf(2 + routing_lines(route_opt - 1)) & proj(3)
+        Return exe_name & "   """ & msf(2 + routing_lines(route_opt - 1)) & proj(3) & """"
     End Function
 End Class

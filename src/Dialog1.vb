@@ -121,9 +121,9 @@ Public Class Dialog1
             TextBox2.Text = fbd.SelectedPath
             TextBox1.SelectAll()
             TextBox1.Select()
+            ' A picked folder is absolute; a cancelled browser leaves the mode as it was.
+            relative_path.Checked = False
         End If
-        ' Runs even when the browser is cancelled, so the dialog is always left in absolute mode.
-        relative_path.Checked = False
     End Sub
     ''' <summary>
     ''' True only for three or more characters with a colon second, such as "C:\x"; "C:" and

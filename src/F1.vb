@@ -300,9 +300,9 @@ Public Class F1
         reader.WriteLine(ListBox1.Items(10))
         reader.WriteLine(ListBox1.Items(11))
         reader.WriteLine(ListBox1.Items(12))
-        ' Item 13 is joined to Proj_path and out_fldr, so the file 10 name is placed inside the
-        ' output folder.
-        reader.WriteLine(Proj_path & "\" & out_fldr & ListBox1.Items(13))
+        ' Item 13 is joined to Proj_path and item 3, the output folder with its trailing
+        ' backslash, so the file 10 name is placed inside the output folder.
+        reader.WriteLine(Proj_path & "\" & ListBox1.Items(3) & ListBox1.Items(13))
         reader.WriteLine(ListBox1.Items(14))
         reader.WriteLine(ListBox1.Items(15))
         reader.WriteLine(ListBox1.Items(16))
@@ -334,9 +334,9 @@ Public Class F1
         End Try
 
         ' Runs the executable "int" from Proj_path, passing the temporary master file as its
-        ' argument. Shell is called with Wait set to False, so this handler returns straight away
-        ' while the simulator runs.
-        Dim path As String = Proj_path & "\" & "int " & Proj_path & "\msfile~"
+        ' argument, both quoted for folders with spaces. Shell is called with Wait set to False,
+        ' so this handler returns straight away while the simulator runs.
+        Dim path As String = """" & Proj_path & "\" & "int"" """ & Proj_path & "\msfile~"""
         Dim retval As Double
         retval = Shell(path, AppWinStyle.MaximizedFocus, False)
     End Sub

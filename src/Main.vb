@@ -462,7 +462,7 @@ Public Class Main
         If (cfrm.exe_name = "") Then
             cfrm.exe_name = "lorriros.exe"
         End If
-        exe_cmd = (cfrm.exe_name & "   " & cfrm.ListBox1.Items(2 + cfrm.routing_lines).ToString & cfrm.master_filename)
+        exe_cmd = (cfrm.exe_name & "   """ & cfrm.ListBox1.Items(2 + cfrm.routing_lines).ToString & cfrm.master_filename & """")
 
         query_st = (" Run " & exe_cmd & " ?")
 
@@ -712,7 +712,13 @@ Public Class Main
         dial.opt_add_cmd = cf.add_cmd
         Dim l As Int16
         l = Application.StartupPath.Length + 1
-        dial.TextBox2.Text = cf.Proj_file_path.Substring(l)
+        If cf.Proj_file_path.StartsWith(Application.StartupPath) AndAlso cf.Proj_file_path.Length > l Then
+            dial.TextBox2.Text = cf.Proj_file_path.Substring(l)
+        Else
+            ' A project kept outside the program's folder is copied by its full path.
+            dial.TextBox2.Text = cf.Proj_file_path
+            dial.relative_path.Checked = False
+        End If
         dial.TextBox1.Text = cf.proj_name
         dial.ShowDialog()
         If (dial.DialogResult = Windows.Forms.DialogResult.OK) Then

@@ -6,10 +6,10 @@ Public Class batch_Item
         F.Title = "Select Master File"
         F.Multiselect = True
         F.Filter = "Integrate Project Files (*.iproj)|*.iproj"
-        ' Cleared before the picker opens, so cancelling it leaves the project field empty.
-        proj_name_txt.Text = ""
 
         If F.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ' Cleared only once files are picked, so cancelling the picker keeps the projects.
+            proj_name_txt.Text = ""
 
             For Each fil As String In F.FileNames
                 ' Selected paths are joined with ";" into one string, e.g. "a.iproj;b.iproj".

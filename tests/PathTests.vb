@@ -52,4 +52,37 @@ Public Class PathTests
         Dim cf As BelraTro.F2 = m.ActiveMdiChild
         OpenAndDeleteOutput(cf, cf.proj_name)
     End Sub
+
+    <Fact>
+    Sub Cancelling_the_folder_browser_keeps_the_relative_folder()
+        Dim dial As New BelraTro.Dialog1
+        dial.Show()
+        Assert.Equal({"Browse For Folder"}, CloseModals(Sub() dial.Button1.PerformClick()))
+        Assert.True(dial.relative_path.Checked)
+        dial.Close()
+    End Sub
+
+    <Fact>
+    Sub Copy_Project_To_copies_a_project_kept_outside_the_program_folder()
+        Dim dir As String = TempDir()
+        Dim m As BelraTro.Main = MainWindow()
+        Dim cf As BelraTro.F2 = Open(MakeProject(dir, "Src"))
+        cf.File1_Nu_nodes.Value = 2
+        cf.save(True, False)
+        m.update_menus()
+        Dim name_copy As New Timer With {.Interval = 100}
+        AddHandler name_copy.Tick, Sub()
+                                       Dim dial As BelraTro.Dialog1 = Application.OpenForms.OfType(Of BelraTro.Dialog1)().FirstOrDefault(Function(d) d.Visible)
+                                       If dial IsNot Nothing Then name_copy.Stop() : dial.TextBox1.Text = "Dst" : dial.OK_Button.PerformClick()
+                                   End Sub
+        name_copy.Start()
+        m.copy_project_menu.PerformClick()
+        name_copy.Stop()
+        Dim ccf As BelraTro.F2 = m.ActiveMdiChild
+        Assert.Equal("Dst", ccf.proj_name)
+        Assert.Equal(4, IO.File.ReadAllLines(dir & "/Dst/Dst_01.txt").Length)
+        Assert.Equal(dir & "\Dst\", IO.File.ReadAllLines(dir & "/Dst/Dst.int")(2))
+        ccf.Close()
+        cf.Close()
+    End Sub
 End Class

@@ -7,7 +7,7 @@ Public Class SimulatorTests
         Dim sim As String = dir & "/sim.sh"
         IO.File.WriteAllText(sim, "#!/bin/sh" & vbLf & "echo ""$@"" >> " & dir & "/runs.log" & vbLf & "exec " & stand_in & " ""$@""" & vbLf)
         Shell("chmod +x " & sim, AppWinStyle.Hide, True)
-        Dim iproj As String = MakeProject(dir, name, exe:=sim)
+        Dim iproj As String = MakeProject(dir & "/my sims", name, exe:=sim)
         Dim cf As BelraTro.F2 = Open(iproj)
         cf.File1_Nu_nodes.Value = 4
         cf.save(True, False)
@@ -52,25 +52,26 @@ Public Class SimulatorTests
         b.items_list.Items.Add(p1 & ";" & p2 & vbTab & "1800" & vbTab & "5 9")
         b.run_items()
         Dim runs() As String = IO.File.ReadAllLines(dir & "/runs.log")
-        Assert.Equal({dir & "\B1\B1.int 5 1800", dir & "\B1\B1.int 9 1800", dir & "\B2\B2.int 5 1800", dir & "\B2\B2.int 9 1800"}, runs)
-        Dim out As String = IO.File.ReadAllText(dir & "/B2/Output/B2_10.out")
+        Assert.Equal({dir & "/my sims\B1\B1.int 5 1800", dir & "/my sims\B1\B1.int 9 1800", dir & "/my sims\B2\B2.int 5 1800", dir & "/my sims\B2\B2.int 9 1800"}, runs)
+        Dim out As String = IO.File.ReadAllText(dir & "/my sims/B2/Output/B2_10.out")
         Assert.Contains("Seed: 9", out)
         Assert.Contains("Nodes: 4", out)
-        Assert.Contains("Simulation time: 1800", IO.File.ReadAllText(dir & "/B2/Output/B2_28.out"))
+        Assert.Contains("Simulation time: 1800", IO.File.ReadAllText(dir & "/my sims/B2/Output/B2_28.out"))
     End Sub
 
     <Fact>
     Sub The_older_editor_starts_int_from_its_project_folder()
-        Dim dir As String = TempDir()
+        Dim dir As String = TempDir() & "/my sims"
+        IO.Directory.CreateDirectory(dir)
         IO.File.Copy(stand_in, dir & "/int")
-        Shell("chmod +x " & dir & "/int", AppWinStyle.Hide, True)
+        Shell("chmod +x """ & dir & "/int""", AppWinStyle.Hide, True)
         Dim cf As New BelraTro.F1
         cf.proj_name = "O"
         cf.Proj_path = dir
         cf.master_filename = dir & "/O.int"
         cf.MdiParent = MainWindow()
         cf.Show()
-        cf.out_fldr_txt.Text = "out\"
+        cf.out_fldr_txt.Text = "out"
         cf.Start_sim.PerformClick()
         Dim f10 As String = dir & "/out/O_file_10"
         Dim t As DateTime = DateTime.Now
