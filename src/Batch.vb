@@ -3,7 +3,7 @@
 ''' with ";", a tab, the simulation time, a tab, and the seeds separated by spaces.
 ''' </summary>
 Public Class Batch
-    Private Const bat_patern As String = "Integrate Batch Files (*.ilst)|*.ilst|All Files (*.*)|*.*"
+    Private Const bat_pattern As String = "Integrate Batch Files (*.ilst)|*.ilst|All Files (*.*)|*.*"
 
     Private Sub Add_item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click
         Dim bi As New batch_Item
@@ -23,7 +23,7 @@ Public Class Batch
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
         Dim file_dialog As New SaveFileDialog
         file_dialog.InitialDirectory = Application.StartupPath
-        file_dialog.Filter = bat_patern
+        file_dialog.Filter = bat_pattern
         If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then write_bat(file_dialog.FileName)
     End Sub
 
@@ -42,7 +42,7 @@ Public Class Batch
         Dim file_dialog As New OpenFileDialog
         file_dialog.InitialDirectory = Application.StartupPath
         file_dialog.Title = "Select Batch File"
-        file_dialog.Filter = bat_patern
+        file_dialog.Filter = bat_pattern
         If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then read_bat(file_dialog.FileName)
     End Sub
 

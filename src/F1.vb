@@ -14,26 +14,26 @@ Public Class F1
 
 
     Private Sub sim_time_txt_TextChanged(sender As Object, e As EventArgs) Handles sim_time_txt.TextChanged
-        line1_chane()
+        line1_change()
     End Sub
 
     Private Sub Freq_out_txt1_TextChanged(sender As Object, e As EventArgs) Handles Freq_out_txt1.TextChanged
-        line1_chane()
+        line1_change()
     End Sub
 
     Private Sub Freq_out_txt2_TextChanged(sender As Object, e As EventArgs) Handles Freq_out_txt2.TextChanged
-        line1_chane()
+        line1_change()
     End Sub
 
     Private Sub Rout_op_txt_TextChanged(sender As Object, e As EventArgs) Handles Rout_op_txt.TextChanged
-        line1_chane()
+        line1_change()
     End Sub
 
     Private Sub pause_check_CheckedChanged(sender As Object, e As EventArgs) Handles pause_check.CheckedChanged
-        line1_chane()
+        line1_change()
     End Sub
 
-    Private Sub line1_chane()
+    Private Sub line1_change()
         txt = "  " & sim_time_txt.Text & " " & Freq_out_txt1.Text & " " & Freq_out_txt2.Text & " " & Rout_op_txt.Text & " " & IIf(pause_check.Checked, 1, 0)
         ListBox1.Items(1) = txt
         ListBox1.SelectedIndex = 1
@@ -270,12 +270,12 @@ Public Class F1
         ' The file is deleted first because the writer below opens in append mode. Without the
         ' delete, the list would be added after the old contents.
         File.Delete(master_filename)
-        Dim reader As StreamWriter
-        reader = My.Computer.FileSystem.OpenTextFileWriter(master_filename, True)
+        Dim writer As StreamWriter
+        writer = My.Computer.FileSystem.OpenTextFileWriter(master_filename, True)
         For j = 0 To ListBox1.Items.Count - 1
-            reader.WriteLine(ListBox1.Items(j))
+            writer.WriteLine(ListBox1.Items(j))
         Next
-        reader.Close()
+        writer.Close()
     End Sub
 
     ''' <summary>
@@ -284,45 +284,45 @@ Public Class F1
     ''' the list holding exactly 33 items (indexes 0 to 32).
     ''' </summary>
     Private Sub Start_sim_Click(sender As Object, e As EventArgs) Handles Start_sim.Click
-        Dim reader As StreamWriter
+        Dim writer As StreamWriter
         Dim msfile As String = Proj_path & "\msfile~"
-        reader = My.Computer.FileSystem.OpenTextFileWriter(msfile, False)
-        reader.WriteLine(ListBox1.Items(0))
-        reader.WriteLine(ListBox1.Items(1))
-        reader.WriteLine(ListBox1.Items(2))
-        reader.WriteLine(Proj_path & "\" & ListBox1.Items(3))
-        reader.WriteLine(Proj_path & "\" & ListBox1.Items(4))
-        reader.WriteLine(Proj_path & "\" & ListBox1.Items(5))
-        reader.WriteLine(Proj_path & "\" & ListBox1.Items(6))
-        reader.WriteLine(Proj_path & "\" & ListBox1.Items(7))
-        reader.WriteLine(Proj_path & "\" & ListBox1.Items(8))
-        reader.WriteLine(ListBox1.Items(9))
-        reader.WriteLine(ListBox1.Items(10))
-        reader.WriteLine(ListBox1.Items(11))
-        reader.WriteLine(ListBox1.Items(12))
+        writer = My.Computer.FileSystem.OpenTextFileWriter(msfile, False)
+        writer.WriteLine(ListBox1.Items(0))
+        writer.WriteLine(ListBox1.Items(1))
+        writer.WriteLine(ListBox1.Items(2))
+        writer.WriteLine(Proj_path & "\" & ListBox1.Items(3))
+        writer.WriteLine(Proj_path & "\" & ListBox1.Items(4))
+        writer.WriteLine(Proj_path & "\" & ListBox1.Items(5))
+        writer.WriteLine(Proj_path & "\" & ListBox1.Items(6))
+        writer.WriteLine(Proj_path & "\" & ListBox1.Items(7))
+        writer.WriteLine(Proj_path & "\" & ListBox1.Items(8))
+        writer.WriteLine(ListBox1.Items(9))
+        writer.WriteLine(ListBox1.Items(10))
+        writer.WriteLine(ListBox1.Items(11))
+        writer.WriteLine(ListBox1.Items(12))
         ' Item 13 is joined to Proj_path and item 3, the output folder with its trailing
         ' backslash, so the file 10 name is placed inside the output folder.
-        reader.WriteLine(Proj_path & "\" & ListBox1.Items(3) & ListBox1.Items(13))
-        reader.WriteLine(ListBox1.Items(14))
-        reader.WriteLine(ListBox1.Items(15))
-        reader.WriteLine(ListBox1.Items(16))
-        reader.WriteLine(ListBox1.Items(17))
-        reader.WriteLine(ListBox1.Items(18))
-        reader.WriteLine(ListBox1.Items(19))
-        reader.WriteLine(ListBox1.Items(20))
-        reader.WriteLine(ListBox1.Items(21))
-        reader.WriteLine(ListBox1.Items(22))
-        reader.WriteLine(ListBox1.Items(23))
-        reader.WriteLine(ListBox1.Items(24))
-        reader.WriteLine(ListBox1.Items(25))
-        reader.WriteLine(ListBox1.Items(26))
-        reader.WriteLine(ListBox1.Items(27))
-        reader.WriteLine(ListBox1.Items(28))
-        reader.WriteLine(ListBox1.Items(29))
-        reader.WriteLine(ListBox1.Items(30))
-        reader.WriteLine(ListBox1.Items(31))
-        reader.WriteLine(ListBox1.Items(32))
-        reader.Close()
+        writer.WriteLine(Proj_path & "\" & ListBox1.Items(3) & ListBox1.Items(13))
+        writer.WriteLine(ListBox1.Items(14))
+        writer.WriteLine(ListBox1.Items(15))
+        writer.WriteLine(ListBox1.Items(16))
+        writer.WriteLine(ListBox1.Items(17))
+        writer.WriteLine(ListBox1.Items(18))
+        writer.WriteLine(ListBox1.Items(19))
+        writer.WriteLine(ListBox1.Items(20))
+        writer.WriteLine(ListBox1.Items(21))
+        writer.WriteLine(ListBox1.Items(22))
+        writer.WriteLine(ListBox1.Items(23))
+        writer.WriteLine(ListBox1.Items(24))
+        writer.WriteLine(ListBox1.Items(25))
+        writer.WriteLine(ListBox1.Items(26))
+        writer.WriteLine(ListBox1.Items(27))
+        writer.WriteLine(ListBox1.Items(28))
+        writer.WriteLine(ListBox1.Items(29))
+        writer.WriteLine(ListBox1.Items(30))
+        writer.WriteLine(ListBox1.Items(31))
+        writer.WriteLine(ListBox1.Items(32))
+        writer.Close()
 
         ' An IOException is only shown in a message box, and the simulator is still launched
         ' afterwards.

@@ -112,7 +112,7 @@ Partial Class F2
         Me.Ph1_Dis = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TS2ndPh = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Ph2_Dis = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.TS3ndPh = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TS3rdPh = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Ph3_Dis = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Sig_Ph4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Ph4_Dis = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -210,7 +210,7 @@ Partial Class F2
         Me.File4_Save_button = New System.Windows.Forms.Button()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.File4_name_txt = New System.Windows.Forms.TextBox()
-        Me.File4_Ist_OD_txt = New System.Windows.Forms.TextBox()
+        Me.File4_First_OD_txt = New System.Windows.Forms.TextBox()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.File4_SF_txt = New System.Windows.Forms.TextBox()
         Me.Label27 = New System.Windows.Forms.Label()
@@ -220,7 +220,7 @@ Partial Class F2
         Me.file4_Des_txt = New System.Windows.Forms.TextBox()
         Me.File3_Frame = New System.Windows.Forms.GroupBox()
         Me.File3_tab = New System.Windows.Forms.TabControl()
-        Me.Fle3_plan1_tab = New System.Windows.Forms.TabPage()
+        Me.File3_plan1_tab = New System.Windows.Forms.TabPage()
         Me.File3_Grid = New System.Windows.Forms.DataGridView()
         Me.Signal_nu = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Initial_cycle_len = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -277,7 +277,7 @@ Partial Class F2
         CType(Me.File4_num_OD, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.File3_Frame.SuspendLayout()
         Me.File3_tab.SuspendLayout()
-        Me.Fle3_plan1_tab.SuspendLayout()
+        Me.File3_plan1_tab.SuspendLayout()
         CType(Me.File3_Grid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.File3_num_plans, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.File3_num_sig, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -766,7 +766,7 @@ Partial Class F2
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.File2_Grid.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle3
         Me.File2_Grid.ColumnHeadersHeight = 40
-        Me.File2_Grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.LinkID, Me.Start_Node, Me.End_Node, Me.Length, Me.Speed, Me.SFR, Me.Num_lanes, Me.VSCOV, Me.Speed_Capacity, Me.Jam_Density, Me.TPI, Me.TPIAT, Me.TPIDT, Me.OLN1, Me.OLN2, Me.TSN, Me.TSFPh, Me.Ph1_Dis, Me.TS2ndPh, Me.Ph2_Dis, Me.TS3ndPh, Me.Ph3_Dis, Me.Sig_Ph4, Me.Ph4_Dis, Me.VCLPI, Me.SLI, Me.LDN})
+        Me.File2_Grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.LinkID, Me.Start_Node, Me.End_Node, Me.Length, Me.Speed, Me.SFR, Me.Num_lanes, Me.VSCOV, Me.Speed_Capacity, Me.Jam_Density, Me.TPI, Me.TPIAT, Me.TPIDT, Me.OLN1, Me.OLN2, Me.TSN, Me.TSFPh, Me.Ph1_Dis, Me.TS2ndPh, Me.Ph2_Dis, Me.TS3rdPh, Me.Ph3_Dis, Me.Sig_Ph4, Me.Ph4_Dis, Me.VCLPI, Me.SLI, Me.LDN})
         Me.File2_Grid.ContextMenuStrip = Me.Grid_mnu
         Me.File2_Grid.Location = New System.Drawing.Point(9, 157)
         Me.File2_Grid.Name = "File2_Grid"
@@ -890,12 +890,12 @@ Partial Class F2
         Me.Ph2_Dis.Name = "Ph2_Dis"
         Me.Ph2_Dis.ToolTipText = "Discharge behavior for second phase"
         Me.Ph2_Dis.Visible = False
-        'TS3ndPh
-        Me.TS3ndPh.HeaderText = "Sig_Ph3"
-        Me.TS3ndPh.Name = "TS3ndPh"
-        Me.TS3ndPh.ToolTipText = "Number of the third phase of the above signal in which this link discharges [inte" & _
+        'TS3rdPh
+        Me.TS3rdPh.HeaderText = "Sig_Ph3"
+        Me.TS3rdPh.Name = "TS3rdPh"
+        Me.TS3rdPh.ToolTipText = "Number of the third phase of the above signal in which this link discharges [inte" & _
         "ger] (1 ≤ |x| ≤ max. number of phases)"
-        Me.TS3ndPh.Visible = False
+        Me.TS3rdPh.Visible = False
         'Ph3_Dis
         Me.Ph3_Dis.HeaderText = "Ph3_Dis"
         Me.Ph3_Dis.Name = "Ph3_Dis"
@@ -1400,7 +1400,7 @@ Partial Class F2
         Me.File4_frame.Controls.Add(Me.File4_Save_button)
         Me.File4_frame.Controls.Add(Me.Label25)
         Me.File4_frame.Controls.Add(Me.File4_name_txt)
-        Me.File4_frame.Controls.Add(Me.File4_Ist_OD_txt)
+        Me.File4_frame.Controls.Add(Me.File4_First_OD_txt)
         Me.File4_frame.Controls.Add(Me.Label26)
         Me.File4_frame.Controls.Add(Me.File4_SF_txt)
         Me.File4_frame.Controls.Add(Me.Label27)
@@ -1557,12 +1557,12 @@ Partial Class F2
         Me.File4_name_txt.Name = "File4_name_txt"
         Me.File4_name_txt.Size = New System.Drawing.Size(169, 20)
         Me.File4_name_txt.TabIndex = 18
-        'File4_Ist_OD_txt
-        Me.File4_Ist_OD_txt.Location = New System.Drawing.Point(94, 110)
-        Me.File4_Ist_OD_txt.Name = "File4_Ist_OD_txt"
-        Me.File4_Ist_OD_txt.Size = New System.Drawing.Size(46, 20)
-        Me.File4_Ist_OD_txt.TabIndex = 16
-        Me.File4_Ist_OD_txt.Text = "0"
+        'File4_First_OD_txt
+        Me.File4_First_OD_txt.Location = New System.Drawing.Point(94, 110)
+        Me.File4_First_OD_txt.Name = "File4_First_OD_txt"
+        Me.File4_First_OD_txt.Size = New System.Drawing.Size(46, 20)
+        Me.File4_First_OD_txt.TabIndex = 16
+        Me.File4_First_OD_txt.Text = "0"
         'Label26
         Me.Label26.AutoSize = True
         Me.Label26.Location = New System.Drawing.Point(5, 113)
@@ -1628,22 +1628,22 @@ Partial Class F2
         Me.File3_Frame.TabStop = False
         Me.File3_Frame.Text = "File3 Setting: Signal File"
         'File3_tab
-        Me.File3_tab.Controls.Add(Me.Fle3_plan1_tab)
+        Me.File3_tab.Controls.Add(Me.File3_plan1_tab)
         Me.File3_tab.Location = New System.Drawing.Point(15, 125)
         Me.File3_tab.Multiline = True
         Me.File3_tab.Name = "File3_tab"
         Me.File3_tab.SelectedIndex = 0
         Me.File3_tab.Size = New System.Drawing.Size(730, 332)
         Me.File3_tab.TabIndex = 30
-        'Fle3_plan1_tab
-        Me.Fle3_plan1_tab.BackColor = System.Drawing.SystemColors.ActiveCaption
-        Me.Fle3_plan1_tab.Controls.Add(Me.File3_Grid)
-        Me.Fle3_plan1_tab.Location = New System.Drawing.Point(4, 22)
-        Me.Fle3_plan1_tab.Name = "Fle3_plan1_tab"
-        Me.Fle3_plan1_tab.Padding = New System.Windows.Forms.Padding(3)
-        Me.Fle3_plan1_tab.Size = New System.Drawing.Size(722, 306)
-        Me.Fle3_plan1_tab.TabIndex = 1
-        Me.Fle3_plan1_tab.Text = "Plan # 1"
+        'File3_plan1_tab
+        Me.File3_plan1_tab.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.File3_plan1_tab.Controls.Add(Me.File3_Grid)
+        Me.File3_plan1_tab.Location = New System.Drawing.Point(4, 22)
+        Me.File3_plan1_tab.Name = "File3_plan1_tab"
+        Me.File3_plan1_tab.Padding = New System.Windows.Forms.Padding(3)
+        Me.File3_plan1_tab.Size = New System.Drawing.Size(722, 306)
+        Me.File3_plan1_tab.TabIndex = 1
+        Me.File3_plan1_tab.Text = "Plan # 1"
         'File3_Grid
         Me.File3_Grid.AllowUserToAddRows = False
         Me.File3_Grid.CausesValidation = False
@@ -1844,7 +1844,7 @@ Partial Class F2
         Me.File3_Frame.ResumeLayout(False)
         Me.File3_Frame.PerformLayout()
         Me.File3_tab.ResumeLayout(False)
-        Me.Fle3_plan1_tab.ResumeLayout(False)
+        Me.File3_plan1_tab.ResumeLayout(False)
         CType(Me.File3_Grid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.File3_num_plans, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.File3_num_sig, System.ComponentModel.ISupportInitialize).EndInit()

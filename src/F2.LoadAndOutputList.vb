@@ -31,7 +31,7 @@ Partial Public Class F2
             Dim file_dialog As New SaveFileDialog
 
             file_dialog.InitialDirectory = Main.dial_init_path
-            file_dialog.Filter = file_patern
+            file_dialog.Filter = file_pattern
 
             If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
@@ -112,7 +112,7 @@ Partial Public Class F2
 
 
             file_dialog.Title = "Select File_3"
-            file_dialog.Filter = file_patern
+            file_dialog.Filter = file_pattern
 
             If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
@@ -150,11 +150,11 @@ Partial Public Class F2
         file3_num_grids = Convert.ToInt32(File3_num_plans.Value)
 
         Dim s_tmp() As String
-        For file2_i = 0 To Int(data(1)) - 1
+        For plan_i = 0 To Int(data(1)) - 1
             If File3_num_sig.Value = 0 Then
                 ' The grid must already have at least num_sig rows and enough phase columns,
                 ' because Rows(sig_num) and Cells(j) are indexed directly below.
-                file3_grids(file2_i).RowCount = 0
+                file3_grids(plan_i).RowCount = 0
             End If
             line = file3_port.ReadLine()
             ' The plan header line must hold only the 1-based plan number; any other token stops
@@ -169,29 +169,29 @@ Partial Public Class F2
             End If
 
             Dim plan_num As Short = Int(s_tmp(0))
-            If (plan_num - 1) <> file2_i Then
+            If (plan_num - 1) <> plan_i Then
                 MsgBox("Error reading file. None matched plan number " & vbLf & _
                        " will stop loafing file.")
                 file3_port.Close()
                 Exit Sub
             End If
-            File3_tab.SelectedIndex = file2_i
+            File3_tab.SelectedIndex = plan_i
             For sig_num = 0 To Int(data(0)) - 1
                 line = file3_port.ReadLine()
                 s_tmp = line.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
 
                 For j As Integer = 0 To 5
-                    file3_grids(file2_i).Rows(sig_num).Cells(j).Value = s_tmp(j)
-                    file3_grids(file2_i).UpdateCellValue(j, sig_num)
+                    file3_grids(plan_i).Rows(sig_num).Cells(j).Value = s_tmp(j)
+                    file3_grids(plan_i).UpdateCellValue(j, sig_num)
                 Next
 
                 ' This reads back the layout written on save. Tokens 0-5 are fixed, the last token
                 ' goes to the last column, and everything between fills the phase columns. A value
                 ' containing a space or tab would shift every later token.
                 For j As Integer = 6 To s_tmp.Length - 2
-                    file3_grids(file2_i).Rows(sig_num).Cells(j).Value = s_tmp(j)
+                    file3_grids(plan_i).Rows(sig_num).Cells(j).Value = s_tmp(j)
                 Next
-                file3_grids(file2_i).Rows(sig_num).Cells(file3_grids(file2_i).Columns.Count - 1).Value = s_tmp(s_tmp.Length - 1)
+                file3_grids(plan_i).Rows(sig_num).Cells(file3_grids(plan_i).Columns.Count - 1).Value = s_tmp(s_tmp.Length - 1)
             Next
 
 
@@ -202,34 +202,34 @@ Partial Public Class F2
     End Sub
     Private Function get_max_phase(ByVal fn As String) As Short()
         ' Indices 0 to 200, so at most 201 plans can be recorded.
-        Dim and_crit(200) As Short
+        Dim max_phases(200) As Short
 
         Dim file3_port As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(fn)
 
-        Dim tit_tmp As String = file3_port.ReadLine
-        tit_tmp = file3_port.ReadLine
+        Dim line As String = file3_port.ReadLine
+        line = file3_port.ReadLine
 
-        Dim srtarr() As String = tit_tmp.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
-        Dim num_sig As Integer = Int(srtarr(0))
+        Dim fields() As String = line.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
+        Dim num_sig As Integer = Int(fields(0))
 
-        ' The For bound is evaluated once, so reassigning srtarr inside the loop does not change
+        ' The For bound is evaluated once, so reassigning fields inside the loop does not change
         ' the number of plans read; the signal count is kept in num_sig for the same reason.
-        For i = 0 To Int(srtarr(1)) - 1
-            tit_tmp = file3_port.ReadLine
+        For i = 0 To Int(fields(1)) - 1
+            line = file3_port.ReadLine
 
             ' Each plan starts at 1 and keeps the largest phase count (column 5) over its signals.
             ' Signals with 2, 3 and 2 phases give 3.
-            and_crit(i) = 1
+            max_phases(i) = 1
             For j = 0 To num_sig - 1
-                tit_tmp = file3_port.ReadLine
-                srtarr = tit_tmp.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
-                If and_crit(i) < Int(srtarr(5)) Then and_crit(i) = Int(srtarr(5))
+                line = file3_port.ReadLine
+                fields = line.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
+                If max_phases(i) < Int(fields(5)) Then max_phases(i) = Int(fields(5))
             Next
         Next
 
         file3_port.Close()
 
-        Return and_crit
+        Return max_phases
 
     End Function
     Private Sub add_columns(ByVal grid_index As Integer, ByVal phase_num_offset As Integer, ByVal num_new_phases As Integer)
@@ -308,7 +308,7 @@ Partial Public Class F2
             file_dialog.InitialDirectory = Proj_path
 
             file_dialog.Title = "Select Master File"
-            file_dialog.Filter = file_patern
+            file_dialog.Filter = file_pattern
 
             If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
@@ -422,7 +422,7 @@ Partial Public Class F2
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub load_msater_file(ByVal fn As String)
+    Private Sub load_master_file(ByVal fn As String)
 
         Dim tmp_str As String
 
@@ -629,12 +629,12 @@ Partial Public Class F2
                     CurrentItem.BeginEdit()
                     Exit Sub
                 End If
-                Dim Left_margine As Integer = CurrentSB.Bounds.Left + 2
+                Dim left_margin As Integer = CurrentSB.Bounds.Left + 2
                 Dim Width As Integer = CurrentSB.Bounds.Width
 
 
                 With TextBox1
-                    .SetBounds(Left_margine + ListView2.Left, CurrentSB.Bounds.Top + ListView2.Top, Width, CurrentSB.Bounds.Height)
+                    .SetBounds(left_margin + ListView2.Left, CurrentSB.Bounds.Top + ListView2.Top, Width, CurrentSB.Bounds.Height)
                     .Text = CurrentSB.Text
                     .Show()
                     .Focus()

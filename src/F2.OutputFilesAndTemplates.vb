@@ -120,22 +120,22 @@ Partial Public Class F2
     Private Sub SAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAT.Click
         Select Case wf
             Case 1
-                file1_gird_temp_idx = File1_Grid.CurrentRow.Index
+                file1_grid_temp_idx = File1_Grid.CurrentRow.Index
                 For i = 1 To File1_Grid.ColumnCount - 1
-                    file1_temp(i) = File1_Grid.Rows(file1_gird_temp_idx).Cells(i).Value
+                    file1_temp(i) = File1_Grid.Rows(file1_grid_temp_idx).Cells(i).Value
                 Next
             Case 2
-                file2_gird_temp_idx = File2_Grid.CurrentRow.Index
+                file2_grid_temp_idx = File2_Grid.CurrentRow.Index
                 For i = 1 To File2_Grid.ColumnCount - 1
-                    file2_temp(i) = File2_Grid.Rows(file2_gird_temp_idx).Cells(i).Value
+                    file2_temp(i) = File2_Grid.Rows(file2_grid_temp_idx).Cells(i).Value
                 Next
             Case 3
-                file3_gird_temp_idx = File3_Grid.CurrentRow.Index
+                file3_grid_temp_idx = File3_Grid.CurrentRow.Index
 
             Case 4
-                file4_gird_temp_idx = File4_Grid.CurrentRow.Index
+                file4_grid_temp_idx = File4_Grid.CurrentRow.Index
             Case 5
-                file5_gird_temp_idx = File5_Grid.CurrentRow.Index
+                file5_grid_temp_idx = File5_Grid.CurrentRow.Index
         End Select
     End Sub
 #End Region
@@ -148,11 +148,11 @@ Partial Public Class F2
                 file2_temp = file2_default_temp.Clone()
             Case 3
                 ' -1 marks that no template row is held.
-                file3_gird_temp_idx = -1
+                file3_grid_temp_idx = -1
             Case 4
-                file4_gird_temp_idx = -1
+                file4_grid_temp_idx = -1
             Case 5
-                file5_gird_temp_idx = -1
+                file5_grid_temp_idx = -1
         End Select
     End Sub
 

@@ -4,7 +4,7 @@ Partial Class F2
     Friend WithEvents File4_Save_button As System.Windows.Forms.Button
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents File4_name_txt As System.Windows.Forms.TextBox
-    Friend WithEvents File4_Ist_OD_txt As System.Windows.Forms.TextBox
+    Friend WithEvents File4_First_OD_txt As System.Windows.Forms.TextBox
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents File4_SF_txt As System.Windows.Forms.TextBox
     Friend WithEvents Label27 As System.Windows.Forms.Label
@@ -47,7 +47,7 @@ Partial Class F2
     Friend WithEvents Common_load_menu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Common_view_menu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents Fle3_plan1_tab As System.Windows.Forms.TabPage
+    Friend WithEvents File3_plan1_tab As System.Windows.Forms.TabPage
     Friend WithEvents File3_Grid As System.Windows.Forms.DataGridView
     Friend WithEvents File3_menu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents File3_save_menu As System.Windows.Forms.ToolStripMenuItem

@@ -12,27 +12,27 @@ Partial Public Class F2
         oFileStream.Close()
         ' The writer opens in append mode, so the delete before it is what keeps earlier content
         ' out of the rewritten file.
-        Dim reading As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(proj_file, True)
+        Dim writer As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(proj_file, True)
 
-        reading.WriteLine(relative_path)
-        reading.WriteLine(proj_name)
+        writer.WriteLine(relative_path)
+        writer.WriteLine(proj_name)
         ' The empty third line and the fixed "false" sixth line hold their places in the layout,
         ' so readers that count lines still find the later values.
-        reading.WriteLine("")
-        reading.WriteLine(master_filename)
-        reading.WriteLine(proj_des)
-        reading.WriteLine("false")
+        writer.WriteLine("")
+        writer.WriteLine(master_filename)
+        writer.WriteLine(proj_des)
+        writer.WriteLine("false")
         ' An empty executable name is replaced and stored back into exe_name, so later code also
         ' sees the default and not an empty string.
         If exe_name = "" Then
             exe_name = "lorriros.exe"
 
         End If
-        reading.WriteLine(exe_name)
+        writer.WriteLine(exe_name)
 
-        reading.WriteLine(run_add_cmd)
-        reading.WriteLine(add_cmd)
-        reading.Close()
+        writer.WriteLine(run_add_cmd)
+        writer.WriteLine(add_cmd)
+        writer.Close()
     End Sub
 
     ''' <summary>

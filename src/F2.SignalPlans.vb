@@ -6,7 +6,7 @@ Partial Class F2
             Dim file_dialog As New OpenFileDialog
             file_dialog.InitialDirectory = Proj_path
             file_dialog.Title = "Select File_5"
-            file_dialog.Filter = file_patern
+            file_dialog.Filter = file_pattern
             If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
                 Call Load_File5(file_dialog.FileName)
@@ -362,7 +362,7 @@ Partial Class F2
         Try
             save_dialog = New SaveFileDialog
             save_dialog.InitialDirectory = Main.dial_init_path
-            save_dialog.Filter = file_patern
+            save_dialog.Filter = file_pattern
             If save_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 Main.dial_init_path = save_dialog.FileName.Substring(0, save_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
                 ' Opened without append, so an existing file is replaced by the list.

@@ -70,7 +70,7 @@ Partial Public Class F2
         Dim file_dialog As New OpenFileDialog
         file_dialog.InitialDirectory = Proj_path
         file_dialog.Title = title
-        file_dialog.Filter = file_patern
+        file_dialog.Filter = file_pattern
         If file_dialog.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Return ""
         Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
         Return file_dialog.FileName
@@ -82,7 +82,7 @@ Partial Public Class F2
     Private Function pick_save_as() As String
         Dim file_dialog As New SaveFileDialog
         file_dialog.InitialDirectory = Main.dial_init_path
-        file_dialog.Filter = file_patern
+        file_dialog.Filter = file_pattern
         If file_dialog.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Return ""
         Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
         Return file_dialog.FileName
@@ -174,7 +174,7 @@ Partial Public Class F2
     End Sub
 
     Private Sub load_file4(ByVal FileName As String)
-        load_table(FileName, file4_Des_txt, File4_Grid, File4_num_OD, File4_Ist_OD_txt, File4_SF_txt)
+        load_table(FileName, file4_Des_txt, File4_Grid, File4_num_OD, File4_First_OD_txt, File4_SF_txt)
     End Sub
 
     Private Sub File4_load_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File4_load_menu.Click, File4_load.Click
@@ -183,12 +183,12 @@ Partial Public Class F2
     End Sub
 
     Private Sub File4_Save_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File4_Save_menu.Click, File4_Save_button.Click
-        write_table(Proj_path & "\" & File4_name_txt.Text, file4_Des_txt, File4_Grid, File4_num_OD, File4_Ist_OD_txt, File4_SF_txt)
+        write_table(Proj_path & "\" & File4_name_txt.Text, file4_Des_txt, File4_Grid, File4_num_OD, File4_First_OD_txt, File4_SF_txt)
     End Sub
 
     Private Sub File4_save_as_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File4_save_as.Click
         Dim fn As String = pick_save_as()
-        If fn <> "" Then write_table(fn, file4_Des_txt, File4_Grid, File4_num_OD, File4_Ist_OD_txt, File4_SF_txt)
+        If fn <> "" Then write_table(fn, file4_Des_txt, File4_Grid, File4_num_OD, File4_First_OD_txt, File4_SF_txt)
     End Sub
 
     Private Sub File4_view_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File4_view_menu.Click, File4_view.Click
@@ -196,17 +196,17 @@ Partial Public Class F2
     End Sub
 
     Private Sub File4_num_OD_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File4_num_OD.ValueChanged
-        set_rows(File4_Grid, File4_num_OD.Value, Val(File4_Ist_OD_txt.Text), file4_default_temp, file4_gird_temp_idx)
-        File4_Ist_OD_txt_TextChanged(Nothing, Nothing)
+        set_rows(File4_Grid, File4_num_OD.Value, Val(File4_First_OD_txt.Text), file4_default_temp, file4_grid_temp_idx)
+        File4_First_OD_txt_TextChanged(Nothing, Nothing)
     End Sub
 
     ''' <summary>
     ''' Keeps Last O-D at First O-D + No. of Demands - 1 and renumbers the O-D column.
     ''' </summary>
-    Private Sub File4_Ist_OD_txt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File4_Ist_OD_txt.TextChanged, File4_Ist_OD_txt.LostFocus
-        File4_Last_OD_txt.Text = (Val(File4_Ist_OD_txt.Text) + File4_num_OD.Value - 1).ToString
+    Private Sub File4_First_OD_txt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File4_First_OD_txt.TextChanged, File4_First_OD_txt.LostFocus
+        File4_Last_OD_txt.Text = (Val(File4_First_OD_txt.Text) + File4_num_OD.Value - 1).ToString
         For i As Integer = 0 To File4_Grid.RowCount - 1
-            File4_Grid.Rows(i).Cells(0).Value = (Val(File4_Ist_OD_txt.Text) + i).ToString
+            File4_Grid.Rows(i).Cells(0).Value = (Val(File4_First_OD_txt.Text) + i).ToString
         Next
     End Sub
 
@@ -228,7 +228,7 @@ Partial Public Class F2
     End Sub
 
     Private Sub File5_num_incident_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File5_num_incident.ValueChanged
-        set_rows(File5_Grid, File5_num_incident.Value, 1, file5_default_temp, file5_gird_temp_idx)
+        set_rows(File5_Grid, File5_num_incident.Value, 1, file5_default_temp, file5_grid_temp_idx)
     End Sub
 
     Private Sub File5_name_txt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File5_name_txt.TextChanged

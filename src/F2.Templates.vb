@@ -16,8 +16,8 @@ Partial Public Class F2
     Dim file3_grids(20) As DataGridView
     Dim file3_num_grids As Integer = 0
 
-    Dim file1_gird_temp_idx As Integer = -1, file2_gird_temp_idx As Integer = -1, file3_gird_temp_idx As Integer = -1
-    Dim file4_gird_temp_idx As Integer = -1, file5_gird_temp_idx As Integer = -1
+    Dim file1_grid_temp_idx As Integer = -1, file2_grid_temp_idx As Integer = -1, file3_grid_temp_idx As Integer = -1
+    Dim file4_grid_temp_idx As Integer = -1, file5_grid_temp_idx As Integer = -1
 
     Dim file1_default_temp() As String = {"#", "0", "0", "1", "-1", "0", "__"}
 

@@ -74,7 +74,7 @@ Partial Public Class F2
     Friend WithEvents Ph1_Dis As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TS2ndPh As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Ph2_Dis As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents TS3ndPh As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TS3rdPh As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Ph3_Dis As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Sig_Ph4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Ph4_Dis As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -94,7 +94,7 @@ Partial Public Class F2
     Public out_fldr As String
     Public in_fldr As String
     Public master_filename As String
-    Public msaterfile_format As String
+    Public masterfile_format As String
     Public relative_path As Boolean
     Public exe_name As String
     Public add_cmd As String
@@ -110,7 +110,7 @@ Partial Public Class F2
     ''' catch-all. Adding a part without its partner shifts every later pair and makes assigning the
     ''' filter throw.
     ''' </summary>
-    Private Const file_patern As String = "Text Files (*.txt)|*.txt|int Files (*.int)|*.int|All Files (*.*)|*.*"
+    Private Const file_pattern As String = "Text Files (*.txt)|*.txt|int Files (*.int)|*.int|All Files (*.*)|*.*"
     ''' <summary>
     ''' These strings also start as Nothing until assigned.
     ''' </summary>

@@ -11,7 +11,7 @@ Public Class TableTests
         cf.File2SF_SC_txt.Text = "0.8"
         cf.File2_Grid(26, 1).Value = "L2"
         cf.File4_num_OD.Value = 2
-        cf.File4_Ist_OD_txt.Text = "5"
+        cf.File4_First_OD_txt.Text = "5"
         cf.File4_SF_txt.Text = "1.5"
         cf.File5_num_incident.Value = 1
         cf.File5_Grid(1, 0).Value = "9"
@@ -32,7 +32,7 @@ Public Class TableTests
         Assert.Equal("0.8", cf.File2SF_SC_txt.Text)
         Assert.Equal("L2", cf.File2_Grid(26, 1).Value)
         Assert.Equal(2, cf.File4_num_OD.Value)
-        Assert.Equal("5", cf.File4_Ist_OD_txt.Text)
+        Assert.Equal("5", cf.File4_First_OD_txt.Text)
         Assert.Equal("1.5", cf.File4_SF_txt.Text)
         Assert.Equal("6", cf.File4_Grid(0, 1).Value)
         Assert.Equal("6", cf.File4_Last_OD_txt.Text)
@@ -69,7 +69,7 @@ Public Class TableTests
         cf.File1_Nu_nodes.Value = 4
         Assert.Equal("4", cf.File1_Grid(0, 3).Value)
         Assert.Equal("-1", cf.File1_Grid(4, 3).Value)
-        cf.File4_Ist_OD_txt.Text = "10"
+        cf.File4_First_OD_txt.Text = "10"
         cf.File4_num_OD.Value = 3
         Assert.Equal("12", cf.File4_Grid(0, 2).Value)
         Assert.Equal("__", cf.File4_Grid(6, 2).Value)
