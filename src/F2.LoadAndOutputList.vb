@@ -54,7 +54,7 @@ Partial Public Class F2
 
                 ' Second line: signal count, plan count and duration, tab separated. Load_File3
                 ' reads them back as tokens 0, 1 and 2.
-                save_f3_port.WriteLine(File3_num_sig.Value.ToString & Chr(9) & File3_num_plans.Value.ToString & Chr(9) & File3_duration_txt.Text)
+                save_f3_port.WriteLine(File3_num_sig.Value.ToString & vbTab & File3_num_plans.Value.ToString & vbTab & File3_duration_txt.Text)
 
                 Dim local_grid As DataGridView
 
@@ -71,7 +71,7 @@ Partial Public Class F2
                         Dim write_str As String = row.Cells(0).Value.ToString
 
                         For cell_i = 1 To 5
-                            write_str += Chr(9) & row.Cells(cell_i).Value.ToString
+                            write_str += vbTab & row.Cells(cell_i).Value.ToString
                         Next
 
                         cell_num = CInt(row.Cells(5).Value.ToString)
@@ -80,13 +80,13 @@ Partial Public Class F2
                         ' column. With n = 2, columns 6 to 9 are written, then the last column,
                         ' for 6 + 4 + 1 fields.
                         For i = 0 To 2 * cell_num - 1
-                            write_str += Chr(9) & row.Cells(6 + i).Value.ToString
+                            write_str += vbTab & row.Cells(6 + i).Value.ToString
                         Next
 
 
                         ' The last column is written after the phase pairs, whatever the grid's
                         ' width.
-                        write_str += Chr(9) & row.Cells(file3_grids(file_i).Columns.Count - 1).Value.ToString
+                        write_str += vbTab & row.Cells(file3_grids(file_i).Columns.Count - 1).Value.ToString
 
 
                         save_f3_port.WriteLine(write_str)
@@ -137,7 +137,7 @@ Partial Public Class F2
 
         Dim data() As String
 
-        data = line.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
+        data = line.Split({vbTab, " "}, StringSplitOptions.RemoveEmptyEntries)
 
         File3_num_plans.Value = Int(data(1))
 
@@ -159,7 +159,7 @@ Partial Public Class F2
             line = file3_port.ReadLine()
             ' The plan header line must hold only the 1-based plan number; any other token stops
             ' the load.
-            s_tmp = line.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
+            s_tmp = line.Split({vbTab, " "}, StringSplitOptions.RemoveEmptyEntries)
 
             If s_tmp.Length > 1 Then
                 MsgBox("Error reading file. " & vbLf & _
@@ -178,7 +178,7 @@ Partial Public Class F2
             File3_tab.SelectedIndex = plan_i
             For sig_num = 0 To Int(data(0)) - 1
                 line = file3_port.ReadLine()
-                s_tmp = line.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
+                s_tmp = line.Split({vbTab, " "}, StringSplitOptions.RemoveEmptyEntries)
 
                 For j As Integer = 0 To 5
                     file3_grids(plan_i).Rows(sig_num).Cells(j).Value = s_tmp(j)
@@ -209,7 +209,7 @@ Partial Public Class F2
         Dim line As String = file3_port.ReadLine
         line = file3_port.ReadLine
 
-        Dim fields() As String = line.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
+        Dim fields() As String = line.Split({vbTab, " "}, StringSplitOptions.RemoveEmptyEntries)
         Dim num_sig As Integer = Int(fields(0))
 
         ' The For bound is evaluated once, so reassigning fields inside the loop does not change
@@ -222,7 +222,7 @@ Partial Public Class F2
             max_phases(i) = 1
             For j = 0 To num_sig - 1
                 line = file3_port.ReadLine
-                fields = line.Split({Chr(9), " "}, StringSplitOptions.RemoveEmptyEntries)
+                fields = line.Split({vbTab, " "}, StringSplitOptions.RemoveEmptyEntries)
                 If max_phases(i) < Int(fields(5)) Then max_phases(i) = Int(fields(5))
             Next
         Next
@@ -327,7 +327,7 @@ Partial Public Class F2
 
                 tmp_str = File0_port.ReadLine
 
-                tmp_str_arr = tmp_str.Split({" ", Chr(9)}, StringSplitOptions.RemoveEmptyEntries)
+                tmp_str_arr = tmp_str.Split({" ", vbTab}, StringSplitOptions.RemoveEmptyEntries)
 
                 sim_time_txt.Text = tmp_str_arr(0)
                 Freq_out_txt1.Text = tmp_str_arr(1)
@@ -346,7 +346,7 @@ Partial Public Class F2
                     ' per line read.
                     ListBox1.Items(2 + i) = tmp_str
 
-                    tmp_str_arr = tmp_str.Split({" ", Chr(9)}, StringSplitOptions.RemoveEmptyEntries)
+                    tmp_str_arr = tmp_str.Split({" ", vbTab}, StringSplitOptions.RemoveEmptyEntries)
 
                     For j As Integer = 1 To 5
                         ' Each routing line must have at least five tokens, which fill grid
@@ -434,7 +434,7 @@ Partial Public Class F2
 
         tmp_str = File0_port.ReadLine
 
-        tmp_str_arr = tmp_str.Split({" ", Chr(9)}, StringSplitOptions.RemoveEmptyEntries)
+        tmp_str_arr = tmp_str.Split({" ", vbTab}, StringSplitOptions.RemoveEmptyEntries)
 
         sim_time_txt.Text = tmp_str_arr(0)
         Freq_out_txt1.Text = tmp_str_arr(1)

@@ -493,7 +493,7 @@ Public Class Main
              
 
             Else
-                MsgBox((cfrm.exe_name & "   file does not exist."), 1, "Error.")
+                MsgBox((cfrm.exe_name & "   file does not exist."), MsgBoxStyle.OkCancel, "Error.")
             End If
 
         End If
