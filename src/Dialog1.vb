@@ -143,10 +143,7 @@ Public Class Dialog1
         End If
     End Function
 
-    ''' <summary>
-    ''' Runs on LostFocus, not on every keystroke.
-    ''' </summary>
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.LostFocus
+    Private Sub TextBox2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.LostFocus
         Dim Bx As MessageBoxButtons
         Dim MsgQuery As String
         Dim Caption As String
