@@ -201,7 +201,6 @@ Partial Public Class F2
 
     End Sub
     Private Function get_max_phase(ByVal fn As String) As Short()
-        ' Indices 0 to 200, so at most 201 plans can be recorded.
         Dim max_phases(200) As Short
 
         Dim file3_port As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(fn)

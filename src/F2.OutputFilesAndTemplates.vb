@@ -1,16 +1,9 @@
 Imports System
-Imports System.Runtime.InteropServices
-Imports System.Security.Permissions
-Imports Microsoft.Win32.SafeHandles
-Imports System.Runtime.InteropServices.ComTypes
 Imports System.Windows.Forms
 
 Partial Public Class F2
     Inherits System.Windows.Forms.Form
 
-#Region "Variables"
-
-#End Region
 #Region "Output Folder selection"
 
     Private Sub open_out_file_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles open_out_file.Click

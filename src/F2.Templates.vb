@@ -1,18 +1,10 @@
-Imports System.Drawing.Text
-Imports System.CodeDom.Compiler.CodeCompiler
-
 Partial Public Class F2
     Inherits System.Windows.Forms.Form
-
-    'Required by the Windows Form Designer
 
     Public master_format As Integer = 1
     Public routing_lines As Integer = 0
     Public line_offset As Integer = 0
 
-    ''' <summary>
-    ''' Upper bound 20 gives 21 slots, indices 0 to 20.
-    ''' </summary>
     Dim file3_grids(20) As DataGridView
     Dim file3_num_grids As Integer = 0
 
@@ -30,9 +22,6 @@ Partial Public Class F2
     Dim file2_temp() As String = {"#", "0", "0", "0", "60", "100", "2", "0", "10", "180", "0", "0", "0", "0", "0", "0", "0", "000", "0", "000", "0", "000", "0", "000", "00000", "11111", "_"}
 
     Dim file3_default_temp() As String = {"#", "0", "0", "1", "-1", "0", "__"}
-    ''' <summary>
-    ''' Left as Nothing until assigned; indexing it earlier throws NullReferenceException.
-    ''' </summary>
     Dim file3_temp() As String
 
     Dim file4_default_temp() As String = {"#", "0", "0", "1", "-1", "0", "__"}
@@ -47,12 +36,10 @@ Partial Public Class F2
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            ' Managed components are released only on an explicit Dispose, not from the finalizer.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' In Finally so the base form is disposed even if components.Dispose throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

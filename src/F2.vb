@@ -83,14 +83,7 @@ Partial Public Class F2
     Friend WithEvents LDN As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ResetRowTemplateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    ''' <summary>
-    ''' String fields start as Nothing, not as an empty string, so calling a member such as Length
-    ''' on one before it is set raises a NullReferenceException.
-    ''' </summary>
     Public Proj_path As String, Proj_file_path As String, proj_name As String, proj_file As String, proj_des As String
-    ''' <summary>
-    ''' Until assigned, the Boolean fields here start False and the Integer fields start 0.
-    ''' </summary>
     Public out_fldr As String
     Public in_fldr As String
     Public master_filename As String
@@ -99,26 +92,10 @@ Partial Public Class F2
     Public exe_name As String
     Public add_cmd As String
     Public run_add_cmd As Boolean
-    ''' <summary>
-    ''' file3_grid_sr is a Short, so it holds only -32768 to 32767. Converting a larger Integer into
-    ''' it raises an OverflowException.
-    ''' </summary>
     Private wf As Integer, file3_grid_sr As Short
-    ''' <summary>
-    ''' The filter is read as pairs of display text and pattern separated by "|", which gives three
-    ''' choices here. A dialog's FilterIndex counts from 1, so 1 is the text-file entry and 3 is the
-    ''' catch-all. Adding a part without its partner shifts every later pair and makes assigning the
-    ''' filter throw.
-    ''' </summary>
     Private Const file_pattern As String = "Text Files (*.txt)|*.txt|int Files (*.int)|*.int|All Files (*.*)|*.*"
-    ''' <summary>
-    ''' These strings also start as Nothing until assigned.
-    ''' </summary>
     Private txt As String, file1 As String, file2 As String, file3 As String, file4 As String, file5 As String, file10 As String
 
-    ''' <summary>
-    ''' Starts False until set.
-    ''' </summary>
     Private bCancelEdit As Boolean
 
     ' The SubItem we're editing
