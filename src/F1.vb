@@ -10,7 +10,7 @@ Public Class F1
     Dim file10 As String
     Dim resFilestream As Stream
     Dim Exeassembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly
-    Dim Mynamespace As String = Exeassembly.GetName.Name.ToString
+    Dim Mynamespace As String = Exeassembly.GetName.Name
 
 
     Private Sub sim_time_txt_TextChanged(sender As Object, e As EventArgs) Handles sim_time_txt.TextChanged
@@ -365,9 +365,6 @@ Public Class F1
         If fdialog.ShowDialog(Me) = DialogResult.OK Then
             Dim FileName As String
             FileName = fdialog.FileName
-            Dim Path As String
-            Path = FileName.LastIndexOfAny({"\"c, "/"c})
-            Path = FileName.Substring(0, FileName.LastIndexOfAny({"\"c, "/"c}))
 
             Dim reader As StreamReader
             reader = My.Computer.FileSystem.OpenTextFileReader(FileName)

@@ -269,11 +269,8 @@ Partial Public Class F2
             pg_n_col.HeaderText = PG.HeaderText.Substring(0, PG.HeaderText.Length - 2) & " " & p_num.ToString()
             par_n_col.HeaderText = PAR.HeaderText.Substring(0, PAR.HeaderText.Length - 2) & " " & p_num.ToString()
 
-            Dim pg_tmp As String = PG.Name & (phase_num_offset + 1 + new_increment).ToString()
-            Dim par_tmp As String = PAR.Name & (phase_num_offset + 1 + new_increment).ToString()
-
-            pg_n_col.Name = pg_tmp
-            par_n_col.Name = par_tmp
+            pg_n_col.Name = PG.Name & (phase_num_offset + 1 + new_increment).ToString()
+            par_n_col.Name = PAR.Name & (phase_num_offset + 1 + new_increment).ToString()
 
             pg_n_col.Width = PG.Width
             par_n_col.Width = PAR.Width

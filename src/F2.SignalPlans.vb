@@ -130,7 +130,7 @@ Partial Class F2
     Private Sub File3_num_plans_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File3_num_plans.ValueChanged
         Dim plan As Integer
         Dim current As Integer
-        Dim i, j, k As Integer
+        Dim k As Integer
         Dim mypage As TabPage
         current = File3_tab.TabCount
         plan = Convert.ToInt32(File3_num_plans.Value)
@@ -428,7 +428,7 @@ Partial Class F2
     End Sub
 
     Private Sub File3_tab_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles File3_tab.Resize
-        Dim i, k, old_width As Integer
+        Dim i, old_width As Integer
         Dim rate, total_width As Double
 
         For i = 0 To file3_num_grids - 1

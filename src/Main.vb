@@ -60,8 +60,7 @@ Public Class Main
         cf.proj_file = filename
         cf.Proj_file_path = proj_path
         m_ChildFormNumber += 1
-        t1 = True
-        cf.relative_path = t1
+        cf.relative_path = True
         cf.Text = proj_name & " (" & filename & ")"
         cf.Proj_path = proj_path & "\" & proj_name
         cf.master_filename = file_name
@@ -168,11 +167,10 @@ Public Class Main
         For i As Integer = 0 To cf.ListBox2.Items.Count - 1
 
             If (i = 0) Then
-                Dim oo As String = " All "
                 Dim item As ListViewItem
 
 
-                item = cf.ListView2.Items.Add(oo)
+                item = cf.ListView2.Items.Add(" All ")
                 item.SubItems.Add("Check/Uncheck All")
                 item.SubItems.Add("")
                 item.SubItems.Item(2).Text = ("   ***")
@@ -321,11 +319,10 @@ Public Class Main
             For i As Integer = 0 To cf.ListBox2.Items.Count - 1
 
                 If (i = 0) Then
-                    Dim oo As String = " All "
                     Dim item As ListViewItem
 
 
-                    item = cf.ListView2.Items.Add(oo)
+                    item = cf.ListView2.Items.Add(" All ")
                     item.SubItems.Add("Check/Uncheck All")
                     item.SubItems.Add("")
                     item.SubItems.Item(2).Text = ("   ***")
@@ -627,13 +624,11 @@ Public Class Main
     End Sub
 
     Private Sub Main_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        SaveSetting(My.Application.Info.AssemblyName.ToString(), "Startup", "dial_init_path", dial_init_path)
+        SaveSetting(My.Application.Info.AssemblyName, "Startup", "dial_init_path", dial_init_path)
     End Sub
 
     Private Sub Main_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim cla As String
-            cla = My.Application.CommandLineArgs.ToString()
             If (My.Application.CommandLineArgs.LongCount() = 0) Then
 
                 dial_init_path = GetSetting(My.Application.Info.AssemblyName, "Startup", "dial_init_path", "")
@@ -758,10 +753,9 @@ Public Class Main
             For i As Integer = 0 To ccf.ListBox2.Items.Count - 1
 
                 If (i = 0) Then
-                    Dim oo As String = " All "
                     Dim item As ListViewItem
 
-                    item = ccf.ListView2.Items.Add(oo)
+                    item = ccf.ListView2.Items.Add(" All ")
                     item.SubItems.Add("Check/Uncheck All")
                     item.SubItems.Add("")
                     item.SubItems.Item(2).Text = ("   ***")
