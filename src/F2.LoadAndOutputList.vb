@@ -556,8 +556,6 @@ Partial Public Class F2
         ' Item 0 is the select-all row and has no output file.
         If CurrentItem.Index = 0 Then Exit Sub
 
-        Dim sb_index As Integer = CurrentItem.SubItems.IndexOf(CurrentSB)
-
         Dim item_i As Short = CShort(CDbl(CurrentItem.Text.Substring(CurrentItem.Text.LastIndexOf(" ") + 1, 2)) + 3 + routing_lines)
 
         ' The open and delete buttons are placed just right of subitem 2. Positions add the

@@ -236,10 +236,9 @@ Partial Class F2
     ''' tab, not on sender, and Tag holds the largest signal count that grid has columns for.
     ''' </summary>
     Private Sub edit_file3_grids(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim grid As DataGridView = CType(sender, DataGridView)
         Dim e_cell As DataGridViewCellEventArgs = CType(e, DataGridViewCellEventArgs)
         Dim current As Integer = File3_tab.SelectedIndex
-        Dim init_sig, max_sig, Del_sig, min_sig, extra_sig, i, j, k, l, m As Integer
+        Dim init_sig, max_sig, Del_sig, min_sig, i, j, k, l, m As Integer
         Try
             ' Columns 0-4 are fixed fields, column 5 is the row's signal count, then two cells per
             ' signal, then one last column. With Tag = 2 a grid has 7 + 2*2 = 11 columns.
@@ -268,7 +267,6 @@ Partial Class F2
                             min_sig = file3_grids(current).Rows(i).Cells(5).Value
                         End If
                     Next
-                    extra_sig = file3_grids(current).ColumnCount - 1
                     For j = 0 To 2 * (init_sig - min_sig) - 1
 
                         ' Removes at Count - 2 so the last column is always kept.
@@ -429,7 +427,7 @@ Partial Class F2
 
     Private Sub File3_tab_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles File3_tab.Resize
         Dim i, old_width As Integer
-        Dim rate, total_width As Double
+        Dim rate As Double
 
         For i = 0 To file3_num_grids - 1
             old_width = file3_grids(i).Width
@@ -439,7 +437,6 @@ Partial Class F2
             rate = file3_grids(i).Width / old_width
             For Each item In file3_grids(i).Columns
                 item.width *= rate
-                total_width += item.width
             Next
 
         Next
