@@ -28,19 +28,8 @@ Partial Public Class F2
 
 
         Try
-            Dim file_dialog As New SaveFileDialog
-
-            file_dialog.InitialDirectory = Main.dial_init_path
-            file_dialog.Filter = file_pattern
-
-            If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-
-
-
-                ' The folder of the chosen file becomes the start folder for the next dialog.
-                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
-
-                Dim fn As String = file_dialog.FileName
+            Dim fn As String = pick_save_as()
+            If fn <> "" Then
 
                 If IO.File.Exists(fn) Then
                     ' The writer below opens in append mode, so the old file is deleted first to
@@ -105,20 +94,10 @@ Partial Public Class F2
     End Sub
     Private Sub File3_load_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File3_load_menu.Click
         Try
-
-            Dim file_dialog As New OpenFileDialog
-
-            file_dialog.InitialDirectory = Proj_path
-
-
-            file_dialog.Title = "Select File_3"
-            file_dialog.Filter = file_pattern
-
-            If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-
-                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
-                Dim maxphase() As Short = get_max_phase(file_dialog.FileName)
-                Load_File3(file_dialog.FileName)
+            Dim fn As String = pick_table("Select File_3")
+            If fn <> "" Then
+                Dim maxphase() As Short = get_max_phase(fn)
+                Load_File3(fn)
 
             End If
 
@@ -299,21 +278,11 @@ Partial Public Class F2
 
     Private Sub Common_load_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Common_load_menu.Click
         Try
-            Dim file_dialog As New OpenFileDialog
-
-            file_dialog.InitialDirectory = Proj_path
-
-            file_dialog.Title = "Select Master File"
-            file_dialog.Filter = file_pattern
-
-            If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
-
-                Dim fn As String = file_dialog.FileName
-
+            Dim fn As String = pick_table("Select Master File")
+            If fn <> "" Then
                 Dim fpath As String = fn.Substring(0, fn.LastIndexOfAny({"\"c, "/"c}))
 
-                Dim File0_port As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(file_dialog.FileName)
+                Dim File0_port As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(fn)
 
                 Dim tmp_str As String
 

@@ -3,54 +3,14 @@ Partial Class F2
 
     Private Sub File5_load_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File5_load_menu.Click
         Try
-            Dim file_dialog As New OpenFileDialog
-            file_dialog.InitialDirectory = Proj_path
-            file_dialog.Title = "Select File_5"
-            file_dialog.Filter = file_pattern
-            If file_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                Main.dial_init_path = file_dialog.FileName.Substring(0, file_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
-                Call Load_File5(file_dialog.FileName)
-            End If
+            Dim fn As String = pick_table("Select File_5")
+            If fn <> "" Then Load_File5(fn)
         Catch err As Exception
             MsgBox(err.Message)
         End Try
     End Sub
-    ''' <summary>
-    ''' Expects a description line, then a line whose first token is the incident count, then one
-    ''' row per incident. Fields are split on tabs or spaces, with empty fields dropped.
-    ''' </summary>
     Private Sub Load_File5(ByVal FileName As String)
-        Dim file_stream As IO.StreamReader
-        Dim data() As String
-        Dim read_line, Title As String
-        Dim i, j As Integer
-        Try
-            file_stream = My.Computer.FileSystem.OpenTextFileReader(FileName)
-            File5_Des_txt.Text = file_stream.ReadLine
-            Title = file_stream.ReadLine
-            data = Title.Split(New String() {vbTab, " "}, StringSplitOptions.RemoveEmptyEntries)
-            ' A count outside the control's Minimum/Maximum throws and ends the load with a
-            ' message.
-            File5_num_incident.Value = Int(data(0))
-
-            File5_Grid.RowCount = File5_num_incident.Value
-            ' Fewer lines than the count, or more fields than grid columns, throws here. Rows
-            ' already read stay in the grid.
-            For i = 0 To File5_Grid.RowCount - 1
-                read_line = file_stream.ReadLine
-                data = read_line.Split(New String() {vbTab, " "}, StringSplitOptions.RemoveEmptyEntries)
-
-                For j = 0 To data.Length - 1
-                    File5_Grid.Rows(i).Cells(j).Value = data(j)
-
-                Next
-
-            Next
-            file_stream.Close()
-        Catch err As Exception
-            If Not file_stream Is Nothing Then file_stream.Close()
-            MsgBox(err.Message)
-        End Try
+        load_table(FileName, File5_Des_txt, File5_Grid, File5_num_incident)
     End Sub
     Private Sub File5_view_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles File5_view_menu.Click
         ' Opens the file named in the name box inside the project folder, not the path last
@@ -354,17 +314,13 @@ Partial Class F2
     End Sub
 
     Private Sub Common_save_as_menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Common_save_as_menu.Click
-        Dim save_dialog As SaveFileDialog
         Dim file_stream As IO.StreamWriter
         Dim i As Integer
         Try
-            save_dialog = New SaveFileDialog
-            save_dialog.InitialDirectory = Main.dial_init_path
-            save_dialog.Filter = file_pattern
-            If save_dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                Main.dial_init_path = save_dialog.FileName.Substring(0, save_dialog.FileName.LastIndexOfAny({"\"c, "/"c}))
+            Dim fn As String = pick_save_as()
+            If fn <> "" Then
                 ' Opened without append, so an existing file is replaced by the list.
-                file_stream = My.Computer.FileSystem.OpenTextFileWriter(save_dialog.FileName, False)
+                file_stream = My.Computer.FileSystem.OpenTextFileWriter(fn, False)
                 For i = 0 To ListBox1.Items.Count - 1
                     file_stream.WriteLine(ListBox1.Items(i))
                 Next
